@@ -1,0 +1,6 @@
+Public Class frmInfo
+
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+End Class

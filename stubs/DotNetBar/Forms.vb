@@ -1,0 +1,120 @@
+' Stands in for the DevComponents control library: forms, style manager, tooltips and the message box.
+Imports System.ComponentModel
+
+Namespace DotNetBar.Metro
+    Public Class MetroForm
+        Inherits Form
+
+        Public Property EnableGlass As Boolean = True
+
+        ' Keys given as Shortcuts of a bar item on this form click that item.
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            Dim item = Bar.FindShortcut(Me, keyData)
+            If item IsNot Nothing AndAlso item.Enabled Then
+                item.PerformClick()
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+    End Class
+End Namespace
+
+Namespace DotNetBar
+    Public Class StyleManager
+        Inherits Component
+
+        Public Property ManagerStyle As eStyle
+        Public Property MetroColorParameters As Metro.ColorTables.MetroColorGeneratorParameters
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+    End Class
+
+    Public Class SuperTooltip
+        Inherits Component
+        Public Property DefaultTooltipSettings As SuperTooltipInfo
+        Public Property LicenseKey As String
+    End Class
+
+    ' A modal dialog named "MessageBoxEx": caption as Text, the message in the Label "Message",
+    ' one button per answer carrying its DialogResult.
+    Public Class MessageBoxEx
+        Public Shared Property EnableGlass As Boolean = True
+
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return ShowBox(Nothing, text, caption, buttons, icon, MessageBoxDefaultButton.Button1)
+        End Function
+
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return ShowBox(Nothing, text, caption, buttons, icon, defaultButton)
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return ShowBox(owner, text, caption, buttons, icon, MessageBoxDefaultButton.Button1)
+        End Function
+
+        Private Shared Function ShowBox(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Using box As New Form With {.Name = "MessageBoxEx", .Text = caption, .FormBorderStyle = FormBorderStyle.FixedDialog,
+                .MaximizeBox = False, .MinimizeBox = False, .ShowInTaskbar = False,
+                .StartPosition = If(owner Is Nothing, FormStartPosition.CenterScreen, FormStartPosition.CenterParent)}
+                Dim picture As New PictureBox With {.Image = IconImage(icon), .Bounds = New Rectangle(12, 12, 32, 32)}
+                Dim message As New Label With {.Name = "Message", .Text = Markup.Strip(text), .Location = New Point(If(picture.Image Is Nothing, 12, 56), 12)}
+                message.Size = TextRenderer.MeasureText(message.Text, box.Font, New Size(420, 0), TextFormatFlags.WordBreak) + New Size(4, 4)
+                box.Controls.Add(picture)
+                box.Controls.Add(message)
+                Dim results = Answers(buttons)
+                Dim y = Math.Max(message.Bottom, picture.Bottom) + 16
+                Dim width = Math.Max(message.Right + 12, results.Length * 94 + 18)
+                For i = 0 To results.Length - 1
+                    Dim b As New Button With {.Text = ButtonText(results(i)), .DialogResult = results(i), .Size = New Size(88, 26),
+                        .Location = New Point(width - (results.Length - i) * 94 - 6, y), .TabIndex = i}
+                    box.Controls.Add(b)
+                    If i = CInt(defaultButton) \ 256 Then
+                        box.AcceptButton = b
+                        box.ActiveControl = b
+                    End If
+                    If results(i) = DialogResult.Cancel OrElse results.Length = 1 Then box.CancelButton = b
+                Next
+                box.ClientSize = New Size(width, y + 38)
+                Return box.ShowDialog(owner)
+            End Using
+        End Function
+
+        Private Shared Function Answers(buttons As MessageBoxButtons) As DialogResult()
+            Select Case buttons
+                Case MessageBoxButtons.OKCancel : Return {DialogResult.OK, DialogResult.Cancel}
+                Case MessageBoxButtons.AbortRetryIgnore : Return {DialogResult.Abort, DialogResult.Retry, DialogResult.Ignore}
+                Case MessageBoxButtons.YesNoCancel : Return {DialogResult.Yes, DialogResult.No, DialogResult.Cancel}
+                Case MessageBoxButtons.YesNo : Return {DialogResult.Yes, DialogResult.No}
+                Case MessageBoxButtons.RetryCancel : Return {DialogResult.Retry, DialogResult.Cancel}
+                Case Else : Return {DialogResult.OK}
+            End Select
+        End Function
+
+        Private Shared Function ButtonText(result As DialogResult) As String
+            Select Case result
+                Case DialogResult.Cancel : Return "Abbrechen"
+                Case DialogResult.Yes : Return "&Ja"
+                Case DialogResult.No : Return "&Nein"
+                Case DialogResult.Retry : Return "&Wiederholen"
+                Case DialogResult.Abort : Return "Abb&rechen"
+                Case DialogResult.Ignore : Return "&Ignorieren"
+                Case Else : Return "OK"
+            End Select
+        End Function
+
+        Private Shared Function IconImage(icon As MessageBoxIcon) As Image
+            Select Case icon
+                Case MessageBoxIcon.Error : Return SystemIcons.Error.ToBitmap()
+                Case MessageBoxIcon.Question : Return SystemIcons.Question.ToBitmap()
+                Case MessageBoxIcon.Exclamation : Return SystemIcons.Exclamation.ToBitmap()
+                Case MessageBoxIcon.Information : Return SystemIcons.Information.ToBitmap()
+                Case Else : Return Nothing
+            End Select
+        End Function
+    End Class
+End Namespace
