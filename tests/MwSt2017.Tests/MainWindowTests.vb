@@ -108,9 +108,10 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
                    Dim shown As New List(Of String)
-                   Ui.Answer("Info über MwSt2017", DialogResult.OK, shown)
+                   ' Product name and version are the running program's: here the test runner's.
+                   Ui.Answer("Info über " & Application.ProductName, DialogResult.OK, shown)
                    f.ButtonItem12.PerformClick()
-                   Assert.Contains("Version 1.0.0.0", shown.Single())
+                   Assert.Contains("Version " & Application.ProductVersion, shown.Single())
                    f.ButtonItem13.PerformClick()
                    Assert.True(Ui.OpenForm(Of frmHilfe)().Visible)
                End Sub)
@@ -127,7 +128,7 @@ Public Class MainWindowTests
                    MySettings.Default.SetWinRechner = True
                    Ui.Click(f.PictureBox3)
                    Ui.Pump(1000)
-                   Dim calc = Process.GetProcessesByName("xcalc")
+                   Dim calc = Process.GetProcesses().Where(Function(p) p.ProcessName.EndsWith("xcalc")).ToArray()
                    Assert.NotEmpty(calc)
                    Array.ForEach(calc, Sub(p) p.Kill())
                End Sub)

@@ -7,6 +7,7 @@ Imports Application = System.Windows.Forms.Application
 ' drives them the way a user does: typed keys go through the form's key preview to the field.
 Module Ui
     Private ReadOnly host As Control
+    Private failure As Exception
 
     Sub New()
         Dim repo = IO.Path.GetDirectoryName(GetType(Ui).Assembly.Location)
@@ -19,6 +20,8 @@ Module Ui
         Dim t As New Thread(Sub()
                                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
                                 Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
+                                ' What a handler throws while the program runs fails the test that runs it.
+                                AddHandler Application.ThreadException, Sub(sender, e) failure = If(failure, e.Exception)
                                 made = New Control
                                 made.CreateControl()
                                 ready.Set()
@@ -38,6 +41,7 @@ Module Ui
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
     Sub Run(action As Action)
         Dim err As Exception = Nothing
+        failure = Nothing
         host.Invoke(Sub()
                         Try
                             action()
@@ -45,6 +49,7 @@ Module Ui
                             err = ex
                         End Try
                     End Sub)
+        err = If(failure, err)
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
 
@@ -63,7 +68,12 @@ Module Ui
 
     ''' <summary>Starts from the default settings, as a first start under a new user does.</summary>
     Function StartNew() As Form1
-        MySettings.Default.Reset()
+        Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
+        ' The tests run under their own HOME, so every settings store in it is the program's.
+        For Each store In IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)).GetFiles("user.config", IO.SearchOption.AllDirectories)
+            store.Delete()
+        Next
+        MySettings.Default.Reload()
         Return Start()
     End Function
 
