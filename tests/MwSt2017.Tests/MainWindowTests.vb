@@ -146,13 +146,16 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Sub ExitClosesTheProgram()
-        Ui.Run(Sub()
-                   Dim f = Ui.StartNew()
-                   f.ButtonItem18.PerformClick()
-                   Ui.Pump(100)
-                   Assert.True(f.IsDisposed OrElse Not f.Visible)
-                   Assert.Empty(Application.OpenForms)
-               End Sub)
+    Sub ExitEndsTheProgram()
+        If Ui.Alone Then
+            Ui.Run(Sub()
+                       Dim f = Ui.StartNew()
+                       f.ButtonItem18.PerformClick()
+                       Ui.Pump(200)
+                       Assert.Empty(Application.OpenForms)
+                       Environment.Exit(3)
+                   End Sub)
+        End If
+        Assert.Equal(3, Ui.RunAlone("MwSt2017.Tests.MainWindowTests.ExitEndsTheProgram"))
     End Sub
 End Class

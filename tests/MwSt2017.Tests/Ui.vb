@@ -14,7 +14,12 @@ Module Ui
         Do Until IO.File.Exists(IO.Path.Combine(repo, "stubs", "services"))
             repo = IO.Path.GetDirectoryName(repo)
         Loop
-        Process.Start("bash", IO.Path.Combine(repo, "stubs", "services") & " start").WaitForExit()
+        If Not Alone Then
+            Using services = Process.Start("bash", IO.Path.Combine(repo, "stubs", "services") & " start")
+                services.WaitForExit()
+                If services.ExitCode <> 0 Then Throw New InvalidOperationException("stubs/services start failed")
+            End Using
+        End If
         ' The thread touches no field of this module while its initialiser waits for it.
         Dim ready As New ManualResetEventSlim, made As Control = Nothing
         Dim t As New Thread(Sub()
@@ -117,6 +122,22 @@ Module Ui
                                End Sub
         timer.Start()
     End Sub
+
+    ''' <summary>True in the process that <see cref="RunAlone"/> started: there the test drives a job
+    ''' that ends the program's process.</summary>
+    ReadOnly Property Alone As Boolean = Environment.GetEnvironmentVariable("MWST_ALONE") IsNot Nothing
+
+    ''' <summary>Runs the named test of this assembly again in a process of its own, with the same
+    ''' HOME and display, and gives that process's exit code.</summary>
+    Function RunAlone(test As String) As Integer
+        Dim runner = Environment.GetCommandLineArgs()(0)
+        Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noappdomain -method ""{2}""", runner, GetType(Ui).Assembly.Location, test)) With {.UseShellExecute = False}
+        info.EnvironmentVariables("MWST_ALONE") = "1"
+        Using child = Process.Start(info)
+            child.WaitForExit()
+            Return child.ExitCode
+        End Using
+    End Function
 
     Function Descendants(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
