@@ -108,8 +108,11 @@ Namespace DotNetBar.Validator
             If ValidationType = eValidationType.OnTextChangedOrFocusLost Then Check(DirectCast(sender, Control))
         End Sub
 
+        ' Only the field that has the focus is losing it: Mono's Form.Close raises Validating for every
+        ' field, where Windows Forms checks the active one only.
         Private Sub OnInputValidating(sender As Object, e As CancelEventArgs)
-            If ValidationType = eValidationType.OnTextChangedOrFocusLost AndAlso Not Check(DirectCast(sender, Control)) Then e.Cancel = True
+            Dim input = DirectCast(sender, Control)
+            If ValidationType = eValidationType.OnTextChangedOrFocusLost AndAlso input.Focused AndAlso Not Check(input) Then e.Cancel = True
         End Sub
     End Class
 

@@ -139,9 +139,14 @@ Namespace DotNetBar
             ButtonFinish.Enabled = last
         End Sub
 
+        ' A click first takes the focus to the button: when the field losing it fails its validation,
+        ' the focus stays there and the click is not carried out.
         Private Sub OnButtonClick(sender As Object, e As EventArgs)
+            Dim button = DirectCast(sender, Button)
+            button.Select()
+            If FindForm()?.ActiveControl IsNot button Then Return
             Dim page = SelectedPage
-            If page Is Nothing OrElse Not page.Raise(DirectCast(sender, Button), Me) Then Return
+            If page Is Nothing OrElse Not page.Raise(button, Me) Then Return
             If sender Is ButtonNext Then SelectedPageIndex += 1
             If sender Is ButtonBack Then SelectedPageIndex -= 1
             If sender Is ButtonCancel AndAlso FindForm() IsNot Nothing Then FindForm().Close()
