@@ -264,6 +264,7 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem20_Click(sender As Object, e As EventArgs) Handles ButtonItem20.Click
+        ButtonItem20.Checked = Not ButtonItem20.Checked
         My.Settings.AutoUpdate = ButtonItem20.Checked
         My.Settings.Save()
     End Sub

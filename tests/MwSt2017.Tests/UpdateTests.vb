@@ -1,0 +1,170 @@
+Imports System.IO
+Imports MwSt2017.My
+Imports Application = System.Windows.Forms.Application
+
+' The update jobs against the update server stand-in: the check on demand and at start, and the download.
+' The installed version is the running program's, here the test runner's Application.ProductVersion.
+Public Class UpdateTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Served As String = If(Environment.GetEnvironmentVariable("MWST_UPDATE_DIR"), Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mwst-stubs", "update"))
+    Private Shared ReadOnly Services As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(UpdateTests).Assembly.Location), "../../../../../stubs/services"))
+    Private offered As String
+
+    ' The version the server offers; what it offered before comes back after the test.
+    Private Sub Offer(version As String)
+        Dim ini = Path.Combine(Served, "update", "mwst2018.ini")
+        offered = If(offered, File.ReadAllText(ini))
+        File.WriteAllText(ini, version)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If offered IsNot Nothing Then File.WriteAllText(Path.Combine(Served, "update", "mwst2018.ini"), offered)
+    End Sub
+
+    ' Runs the action on the window with that caption once it shows, a modal one too.
+    Private Shared Sub OnShow(caption As String, action As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = caption AndAlso f.Visible)
+                                   If window Is Nothing Then Return
+                                   timer.Dispose()
+                                   action(window)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Shared Function Alerts() As IEnumerable(Of String)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Name = "DesktopAlert").Select(Function(f) f.Text).ToList()
+    End Function
+
+    Private Shared ReadOnly Property IniGone As Boolean
+        Get
+            Return Not File.Exists(Application.CommonAppDataPath & "mwst2018.ini")
+        End Get
+    End Property
+
+    <Fact>
+    Sub CheckShowsANewerVersionOrNone()
+        Ui.Run(Sub()
+                   Dim f = Ui.StartNew()
+                   Offer("9.9")
+                   f.ButtonItem14.PerformClick()
+                   Assert.Contains("MwSt. 2018" & vbCrLf & "Es ist eine neue Version verfügbar. Bitte aktualisieren Sie die Software.", Alerts())
+                   Dim u = Ui.OpenForm(Of frmUpdate)()
+                   Assert.Contains(">9.9<", u.ReflectionLabel1.Text)
+                   Assert.Equal("Momentan installiert: " & Application.ProductVersion, u.LabelX2.Text)
+                   Assert.True(IniGone)
+
+                   Offer(Application.ProductVersion)
+                   f = Ui.StartNew()
+                   Dim shown As New List(Of String)
+                   Ui.Answer("Prüfung abgeschlossen", DialogResult.OK, shown)
+                   f.ButtonItem14.PerformClick()
+                   Assert.Contains("Kein Update verfügbar", shown.Single())
+                   Assert.Null(Ui.OpenForm(Of frmUpdate)())
+                   Assert.Empty(Alerts())
+                   Assert.True(IniGone)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AutomaticCheckAtStartCanBeSwitched()
+        Ui.Run(Sub()
+                   Dim f = Ui.StartNew()
+                   Assert.True(f.ButtonItem20.Checked)
+                   f.ButtonItem20.PerformClick()
+                   Assert.False(f.ButtonItem20.Checked)
+                   Offer("9.9")
+                   f = Ui.Start()
+                   Assert.False(f.ButtonItem20.Checked)
+                   Assert.Null(Ui.OpenForm(Of frmUpdate)())
+
+                   f.ButtonItem20.PerformClick()
+                   f = Ui.Start()
+                   Assert.True(f.ButtonItem20.Checked)
+                   Assert.Contains(">9.9<", Ui.OpenForm(Of frmUpdate)().ReflectionLabel1.Text)
+                   Assert.NotEmpty(Alerts())
+                   Assert.True(IniGone)
+
+                   Offer(Application.ProductVersion)
+                   Ui.Start()
+                   Assert.Null(Ui.OpenForm(Of frmUpdate)())
+                   Assert.Empty(Alerts())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DownloadToAChosenFolderKeepsTheChoices()
+        Ui.Run(Sub()
+                   Dim folder = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Downloads")).FullName
+                   Dim f = Ui.StartNew()
+                   Offer("9.9")
+                   f.ButtonItem14.PerformClick()
+                   Dim progress As New List(Of String), shown As New List(Of String)
+                   OnShow("Update Downloader", Sub(w)
+                                                   Dim d = DirectCast(w, frmDownloader)
+                                                   d.FolderBrowserDialog1.SelectedPath = folder
+                                                   OnShow("Browse For Folder", Sub(b) b.Controls.OfType(Of Button).Single(Function(x) x.Text = "OK").PerformClick())
+                                                   d.Button3.PerformClick()
+                                                   Ui.Click(d.CheckPfad)
+                                                   Ui.Click(d.CheckClose)
+                                                   AddHandler d.lblProgress.TextChanged, Sub() progress.Add(d.ProgressBar1.Value & ": " & d.lblProgress.Text)
+                                                   Ui.Answer("Download abgeschlossen", DialogResult.OK, shown)
+                                                   d.Button1.PerformClick()
+                                               End Sub)
+                   Ui.OpenForm(Of frmUpdate)().ButtonX1.PerformClick()
+                   Dim target = Path.Combine(folder, "mwst2018.exe")
+                   Assert.Equal(File.ReadAllBytes(Path.Combine(Served, "mwst2018.exe")), File.ReadAllBytes(target))
+                   Assert.Contains("Der Download wurde erfolgreich abgeschlossen.", shown.Single())
+                   Dim kb = CLng(New FileInfo(target).Length / 1024)
+                   Assert.Equal("100: " & kb & " KB von " & kb & " KB", progress.Last())
+                   Assert.True(progress.Count > 2)
+
+                   ' A closed dialog is no open form, so the restart drops its default instance here.
+                   MyProject.Forms.frmDownloader = Nothing
+                   Ui.Start()
+                   Dim again As String = Nothing
+                   OnShow("Update Downloader", Sub(w)
+                                                   Dim d = DirectCast(w, frmDownloader)
+                                                   again = d.txtLocalFile.Text & "|" & d.CheckPfad.Checked & "|" & d.CheckClose.Checked
+                                                   d.Button4.PerformClick()
+                                               End Sub)
+                   Ui.OpenForm(Of frmUpdate)().ButtonX1.PerformClick()
+                   Assert.Equal(folder & "\mwst2018.exe|True|True", again)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub FailedDownloadCanBeTriedAgain()
+        Ui.Run(Sub()
+                   Dim desktop = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop)).FullName
+                   Dim f = Ui.StartNew()
+                   Offer("9.9")
+                   f.ButtonItem14.PerformClick()
+                   Process.Start("bash", Services & " stop update").WaitForExit()
+                   Dim target As String = Nothing, enabled As Boolean, shown As String = Nothing
+                   OnShow("Update Downloader", Sub(w)
+                                                   Dim d = DirectCast(w, frmDownloader)
+                                                   target = d.txtLocalFile.Text
+                                                   OnShow("Fehler", Sub(m)
+                                                                        shown = Ui.Shown(m)
+                                                                        m.Close()
+                                                                        OnShow(d.Text, Sub()
+                                                                                           enabled = d.Button1.Enabled AndAlso Not d.Button2.Enabled
+                                                                                           d.Button4.PerformClick()
+                                                                                       End Sub)
+                                                                    End Sub)
+                                                   d.Button1.PerformClick()
+                                               End Sub)
+                   Try
+                       Ui.OpenForm(Of frmUpdate)().ButtonX1.PerformClick()
+                   Finally
+                       Process.Start("bash", Services & " start update").WaitForExit()
+                   End Try
+                   Assert.Equal(desktop & "\mwst2018.exe", target)
+                   Assert.Contains("Connection refused", shown)
+                   Assert.True(enabled)
+               End Sub)
+    End Sub
+End Class
