@@ -49,10 +49,13 @@ Namespace DotNetBar
         End Sub
     End Class
 
-    ' A button that lets the user pick a colour; the colour shows in SelectedColorImageRectangle of the image.
+    ' A button that drops down a grid of colours (a Form named "ColorPicker"); the colour clicked
+    ' becomes SelectedColor and shows in SelectedColorImageRectangle of the image.
     Public Class ColorPickerButton
         Inherits ButtonX
 
+        Private Shared ReadOnly Palette As Color() = {Color.Black, Color.DimGray, Color.Silver, Color.White, Color.DarkRed, Color.Red,
+            Color.OrangeRed, Color.Orange, Color.Yellow, Color.Green, Color.Lime, Color.Teal, Color.Navy, Color.Blue, Color.Purple, Color.Magenta}
         Private _color As Color = Color.Black
 
         Public Property SelectedColorImageRectangle As Rectangle
@@ -69,9 +72,19 @@ Namespace DotNetBar
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
-            Using dialog As New ColorDialog With {.Color = _color}
-                If dialog.ShowDialog(FindForm()) = DialogResult.OK Then SelectedColor = dialog.Color
-            End Using
+            Dim grid As New Form With {.Name = "ColorPicker", .FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False,
+                .StartPosition = FormStartPosition.Manual, .Location = PointToScreen(New Point(0, Height)), .ClientSize = New Size(98, 98)}
+            For i = 0 To Palette.Length - 1
+                Dim c = Palette(i)
+                Dim swatch As New Button With {.BackColor = c, .FlatStyle = FlatStyle.Flat, .Bounds = New Rectangle(2 + (i Mod 4) * 24, 2 + (i \ 4) * 24, 22, 22)}
+                AddHandler swatch.Click, Sub()
+                                             SelectedColor = c
+                                             grid.Close()
+                                         End Sub
+                grid.Controls.Add(swatch)
+            Next
+            AddHandler grid.Deactivate, Sub() grid.Close()
+            grid.Show(FindForm())
         End Sub
 
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)

@@ -7,6 +7,38 @@ Namespace DotNetBar.Metro
 
         Public Property EnableGlass As Boolean = True
 
+        ' Windows centres a CenterScreen form before Load, so a position the Load handler sets stays;
+        ' Mono centres it after Load, so here it is centred first and then kept where Load puts it.
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If StartPosition = FormStartPosition.CenterScreen Then
+                CenterToScreen()
+                StartPosition = FormStartPosition.Manual
+            End If
+            MyBase.OnLoad(e)
+        End Sub
+
+        ' Windows minimises a window at once and raises Resize; under X only a window manager does,
+        ' and without one (as under Xvfb) nothing happens. So a minimised state asked for is kept here.
+        Private minimised As Boolean
+
+        Public Shadows Property WindowState As FormWindowState
+            Get
+                Return If(minimised, FormWindowState.Minimized, MyBase.WindowState)
+            End Get
+            Set(value As FormWindowState)
+                MyBase.WindowState = value
+                If minimised = (value = FormWindowState.Minimized) Then Return
+                minimised = Not minimised
+                OnResize(EventArgs.Empty)
+            End Set
+        End Property
+
+        ' Hiding a modal form ends its ShowDialog; Mono then closes it and raises FormClosed, which
+        ' Windows does not for a form that was only hidden.
+        Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
+            If Visible OrElse Not Modal Then MyBase.OnFormClosed(e)
+        End Sub
+
         ' Keys given as Shortcuts of a bar item on this form click that item.
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             Dim item = Bar.FindShortcut(Me, keyData)
