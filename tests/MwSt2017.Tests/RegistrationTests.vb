@@ -6,26 +6,6 @@ Public Class RegistrationTests
     ' The key the registration puts into the key box; the licence check does not accept it.
     Const RegistrationKey = "ST38U-TZRGH-8D5F6-MWS18"
 
-    ''' <summary>Drives the wizard once the activation link has opened it as a modal dialog; closes it
-    ''' afterwards if it is still open, so the link's handler goes on.</summary>
-    Private Shared Sub WhenOpen(drive As Action(Of frmAnmeldung))
-        ' A closed modal dialog is only hidden and stays the default instance, out of reach of Ui.Start's
-        ' closing of open windows: a new start of the program gets a new one.
-        MyProject.Forms.frmAnmeldung = Nothing
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim w = Ui.OpenForm(Of frmAnmeldung)()
-                                   If w Is Nothing OrElse Not w.Visible Then Return
-                                   timer.Dispose()
-                                   Try
-                                       drive(w)
-                                   Finally
-                                       If w.Visible Then w.Wizard1.ButtonCancel.PerformClick()
-                                   End Try
-                               End Sub
-        timer.Start()
-    End Sub
-
     ''' <summary>Goes on to page 2 and enters the personal data.</summary>
     Private Shared Sub EnterData(w As frmAnmeldung, mail As String)
         w.Wizard1.ButtonNext.PerformClick()
@@ -39,14 +19,6 @@ Public Class RegistrationTests
         Return If(Environment.GetEnvironmentVariable("MWST_MAIL_DIR"), IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mwst-stubs", "mail"))
     End Function
 
-    Private Shared Sub MailServer(command As String)
-        Dim repo = IO.Path.GetDirectoryName(GetType(RegistrationTests).Assembly.Location)
-        Do Until IO.File.Exists(IO.Path.Combine(repo, "stubs", "services"))
-            repo = IO.Path.GetDirectoryName(repo)
-        Loop
-        Process.Start("bash", IO.Path.Combine(repo, "stubs", "services") & " " & command & " mail").WaitForExit()
-    End Sub
-
     <Fact>
     Sub RegistrationMailsTheDataAndFillsInTheKey()
         Ui.Run(Sub()
@@ -54,7 +26,7 @@ Public Class RegistrationTests
                    Dim sent = IO.Directory.GetFiles(MailDir()).Length
                    Dim titles As New List(Of String), summary As String() = Nothing, shown As New List(Of String)
                    Ui.Answer("Registrierung abgeschlossen", DialogResult.OK, shown)
-                   WhenOpen(Sub(w)
+                   Ui.During(Of frmAnmeldung)(Sub(w)
                                 Dim z = w.Wizard1
                                 titles.Add(z.SelectedPage.PageTitle)
                                 EnterData(w, "max@example.org")
@@ -92,7 +64,7 @@ Public Class RegistrationTests
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
                    Dim err = "", stayed As Integer, moved As Integer, focused As Boolean
-                   WhenOpen(Sub(w)
+                   Ui.During(Of frmAnmeldung)(Sub(w)
                                 EnterData(w, "max@example")
                                 err = w.ErrorProvider1.GetError(w.TextBoxX1)
                                 w.Wizard1.ButtonNext.PerformClick()
@@ -115,10 +87,10 @@ Public Class RegistrationTests
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
                    Dim shown As New List(Of String), open As Boolean
-                   MailServer("stop")
+                   Ui.Services("stop mail")
                    Try
                        Ui.Answer("Fehler", DialogResult.OK, shown)
-                       WhenOpen(Sub(w)
+                       Ui.During(Of frmAnmeldung)(Sub(w)
                                     EnterData(w, "max@example.org")
                                     w.Wizard1.ButtonNext.PerformClick()
                                     w.Wizard1.ButtonNext.PerformClick()
@@ -127,7 +99,7 @@ Public Class RegistrationTests
                                 End Sub)
                        Ui.Click(f.LinkLabel2)
                    Finally
-                       MailServer("start")
+                       Ui.Services("start mail")
                    End Try
                    Assert.Contains("Es ist ein Fehler beim Versenden der Bewertung aufgetreten.", shown.Single())
                    Assert.True(open)
@@ -139,7 +111,7 @@ Public Class RegistrationTests
     Sub TheKeyPanelRejectsTheRegistrationKey()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   WhenOpen(Sub(w) w.Wizard1.ButtonCancel.PerformClick())
+                   Ui.During(Of frmAnmeldung)(Sub(w) w.Wizard1.ButtonCancel.PerformClick())
                    Ui.Click(f.LinkLabel2)
                    Assert.True(f.Panel1.Visible)
                    Dim shown As New List(Of String)

@@ -8,40 +8,17 @@ Imports Application = System.Windows.Forms.Application
 ' Rate editor, save menu, always on top, compact view, settings dialog, autostart, reset and tray.
 Public Class SettingsAndViewsTests
 
-    ' Runs the steps in the window of type T once it shows, also in the modal loop of the call
-    ' that opens it; a window a failed step left open is closed.
-    Private Shared Sub During(Of T As Form)(steps As Action(Of T))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim window = Ui.OpenForm(Of T)()
-                                   If window Is Nothing OrElse Not window.Visible Then Return
-                                   timer.Dispose()
-                                   Try
-                                       steps(window)
-                                   Finally
-                                       If window.Visible Then window.Dispose()
-                                   End Try
-                               End Sub
-        timer.Start()
-    End Sub
-
     ' The compact view opened from the main window, its item unlocked as the licence would.
     Private Shared Sub Compact(f As Form1, steps As Action(Of frmKleines))
         f.ButtonItem11.Enabled = True
-        During(steps)
+        Ui.During(steps)
         f.ButtonItem11.PerformClick()
     End Sub
 
     Private Shared Sub Settings(f As Form1, steps As Action(Of frmSettings))
-        During(steps)
+        Ui.During(steps)
         f.ButtonItem15.PerformClick()
     End Sub
-
-    ' A restart also gives the program a new compact window.
-    Private Shared Function Restart() As Form1
-        MyProject.Forms.frmKleines = Nothing
-        Return Ui.Start()
-    End Function
 
     Private Shared Sub Follow(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -60,7 +37,7 @@ Public Class SettingsAndViewsTests
     Sub RateEditorAddsMovesDeletesAndSaves()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   During(Of frmOpt1)(Sub(o)
+                   Ui.During(Of frmOpt1)(Sub(o)
                        Assert.Equal("19|7", Items(o.ListBox1))
                        Ui.Type(o.TextBox1, "16a|%")
                        Assert.Equal("16", o.TextBox1.Text)
@@ -121,7 +98,7 @@ Public Class SettingsAndViewsTests
                        Assert.True(k.TopMost)
                        k.ButtonX5.PerformClick()
                    End Sub)
-                   f = Restart()
+                   f = Ui.Start()
                    Assert.True(f.TopMost And f.SwitchButton1.Value)
                    Compact(f, Sub(k)
                        Assert.True(k.TopMost)
@@ -164,7 +141,7 @@ Public Class SettingsAndViewsTests
                    End Sub)
                    Assert.True(f.Visible)
                    Assert.Equal({"19", "100,00", "19", "119"}, {f.x.Text, f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
-                   f = Restart()
+                   f = Ui.Start()
                    Compact(f, Sub(k)
                        Assert.Equal(New Point(60, 50), k.Location)
                        Follow(k.LinkLabel1)
@@ -203,7 +180,7 @@ Public Class SettingsAndViewsTests
         Assert.Equal(3, Ui.RunAlone("MwSt2017.Tests.SettingsAndViewsTests.ClosingTheCompactViewWithYesEndsTheProgram"))
         Ui.Run(Sub()
                    MySettings.Default.Reload()
-                   Compact(Restart(), Sub(k)
+                   Compact(Ui.Start(), Sub(k)
                        Assert.Equal(New Point(70, 80), k.Location)
                        k.ButtonX5.PerformClick()
                    End Sub)

@@ -9,17 +9,13 @@ Module Ui
     Private ReadOnly host As Control
     Private failure As Exception
 
+    Private ReadOnly repo As String = IO.Path.GetDirectoryName(GetType(Ui).Assembly.Location)
+
     Sub New()
-        Dim repo = IO.Path.GetDirectoryName(GetType(Ui).Assembly.Location)
         Do Until IO.File.Exists(IO.Path.Combine(repo, "stubs", "services"))
             repo = IO.Path.GetDirectoryName(repo)
         Loop
-        If Not Alone Then
-            Using services = Process.Start("bash", IO.Path.Combine(repo, "stubs", "services") & " start")
-                services.WaitForExit()
-                If services.ExitCode <> 0 Then Throw New InvalidOperationException("stubs/services start failed")
-            End Using
-        End If
+        If Not Alone Then Services("start")
         ' The thread touches no field of this module while its initialiser waits for it.
         Dim ready As New ManualResetEventSlim, made As Control = Nothing
         Dim t As New Thread(Sub()
@@ -58,13 +54,41 @@ Module Ui
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
 
+    ''' <summary>Starts or stops the stand-in servers: stubs/services with these words.</summary>
+    Sub Services(command As String)
+        Using run = Process.Start("bash", IO.Path.Combine(repo, "stubs", "services") & " " & command)
+            run.WaitForExit()
+            If run.ExitCode <> 0 Then Throw New InvalidOperationException("stubs/services " & command & " failed")
+        End Using
+    End Sub
+
+    ''' <summary>Runs the steps in the window of type T once it shows, also in the modal loop of the
+    ''' call that opens it; a window a failed step left open is closed.</summary>
+    Sub During(Of T As Form)(steps As Action(Of T))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim window = OpenForm(Of T)()
+                                   If window Is Nothing OrElse Not window.Visible Then Return
+                                   timer.Dispose()
+                                   Try
+                                       steps(window)
+                                   Finally
+                                       If window.Visible Then window.Dispose()
+                                   End Try
+                               End Sub
+        timer.Start()
+    End Sub
+
     ''' <summary>A restart of the program: settings saved and every window closed, as at the
     ''' program's end, then the saved settings read again and the main window opened through the
     ''' application framework's default instance.</summary>
     Function Start() As Form1
         MySettings.Default.Save()
         Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
-        MyProject.Forms.Form1 = Nothing
+        ' A closed modal window is only hidden: every default instance goes, the new start makes new ones.
+        For Each window In MyProject.Forms.GetType().GetProperties()
+            window.SetValue(MyProject.Forms, Nothing)
+        Next
         MySettings.Default.Reload()
         MyProject.Forms.Form1.Show()
         Pump(100)

@@ -8,7 +8,6 @@ Public Class UpdateTests
     Implements IDisposable
 
     Private Shared ReadOnly Served As String = If(Environment.GetEnvironmentVariable("MWST_UPDATE_DIR"), Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mwst-stubs", "update"))
-    Private Shared ReadOnly Services As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(UpdateTests).Assembly.Location), "../../../../../stubs/services"))
     Private offered As String
 
     ' The version the server offers; what it offered before comes back after the test.
@@ -122,7 +121,6 @@ Public Class UpdateTests
                    Assert.True(progress.Count > 2)
 
                    ' A closed dialog is no open form, so the restart drops its default instance here.
-                   MyProject.Forms.frmDownloader = Nothing
                    Ui.Start()
                    Dim again As String = Nothing
                    OnShow("Update Downloader", Sub(w)
@@ -142,7 +140,7 @@ Public Class UpdateTests
                    Dim f = Ui.StartNew()
                    Offer("9.9")
                    f.ButtonItem14.PerformClick()
-                   Process.Start("bash", Services & " stop update").WaitForExit()
+                   Ui.Services("stop update")
                    Dim target As String = Nothing, enabled As Boolean, shown As String = Nothing
                    OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
@@ -160,7 +158,7 @@ Public Class UpdateTests
                    Try
                        Ui.OpenForm(Of frmUpdate)().ButtonX1.PerformClick()
                    Finally
-                       Process.Start("bash", Services & " start update").WaitForExit()
+                       Ui.Services("start update")
                    End Try
                    Assert.Equal(desktop & "\mwst2018.exe", target)
                    Assert.Contains("Connection refused", shown)
