@@ -135,14 +135,21 @@ Module Ui
     ''' <summary>Answers the next modal dialog whose caption is given by clicking the button that
     ''' gives the result; what the dialog said is kept in shown.</summary>
     Sub Answer(caption As String, result As DialogResult, Optional shown As List(Of String) = Nothing)
+        OnShow(caption, Sub(dialog)
+                            shown?.Add(String.Join(vbLf, Texts(dialog)))
+                            Dim button = Descendants(dialog).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = result)
+                            If button Is Nothing Then dialog.Close() Else button.PerformClick()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Runs the action on the window with that caption once it shows, a modal one too.</summary>
+    Sub OnShow(caption As String, action As Action(Of Form))
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = caption AndAlso f.Visible)
-                                   If dialog Is Nothing Then Return
+                                   Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = caption AndAlso f.Visible)
+                                   If window Is Nothing Then Return
                                    timer.Dispose()
-                                   shown?.Add(String.Join(vbLf, Texts(dialog)))
-                                   Dim button = Descendants(dialog).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = result)
-                                   If button Is Nothing Then dialog.Close() Else button.PerformClick()
+                                   action(window)
                                End Sub
         timer.Start()
     End Sub

@@ -21,18 +21,6 @@ Public Class UpdateTests
         If offered IsNot Nothing Then File.WriteAllText(Path.Combine(Served, "update", "mwst2018.ini"), offered)
     End Sub
 
-    ' Runs the action on the window with that caption once it shows, a modal one too.
-    Private Shared Sub OnShow(caption As String, action As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = caption AndAlso f.Visible)
-                                   If window Is Nothing Then Return
-                                   timer.Dispose()
-                                   action(window)
-                               End Sub
-        timer.Start()
-    End Sub
-
     Private Shared Function Alerts() As IEnumerable(Of String)
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Name = "DesktopAlert").Select(Function(f) f.Text).ToList()
     End Function
@@ -101,10 +89,10 @@ Public Class UpdateTests
                    Offer("9.9")
                    f.ButtonItem14.PerformClick()
                    Dim progress As New List(Of String), shown As New List(Of String)
-                   OnShow("Update Downloader", Sub(w)
+                   Ui.OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
                                                    d.FolderBrowserDialog1.SelectedPath = folder
-                                                   OnShow("Browse For Folder", Sub(b) b.Controls.OfType(Of Button).Single(Function(x) x.Text = "OK").PerformClick())
+                                                   Ui.OnShow("Browse For Folder", Sub(b) b.Controls.OfType(Of Button).Single(Function(x) x.Text = "OK").PerformClick())
                                                    d.Button3.PerformClick()
                                                    Ui.Click(d.CheckPfad)
                                                    Ui.Click(d.CheckClose)
@@ -123,7 +111,7 @@ Public Class UpdateTests
                    ' A closed dialog is no open form, so the restart drops its default instance here.
                    Ui.Start()
                    Dim again As String = Nothing
-                   OnShow("Update Downloader", Sub(w)
+                   Ui.OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
                                                    again = d.txtLocalFile.Text & "|" & d.CheckPfad.Checked & "|" & d.CheckClose.Checked
                                                    d.Button4.PerformClick()
@@ -142,13 +130,13 @@ Public Class UpdateTests
                    f.ButtonItem14.PerformClick()
                    Ui.Services("stop update")
                    Dim target As String = Nothing, enabled As Boolean, shown As String = Nothing
-                   OnShow("Update Downloader", Sub(w)
+                   Ui.OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
                                                    target = d.txtLocalFile.Text
-                                                   OnShow("Fehler", Sub(m)
+                                                   Ui.OnShow("Fehler", Sub(m)
                                                                         shown = Ui.Shown(m)
                                                                         m.Close()
-                                                                        OnShow(d.Text, Sub()
+                                                                        Ui.OnShow(d.Text, Sub()
                                                                                            enabled = d.Button1.Enabled AndAlso Not d.Button2.Enabled
                                                                                            d.Button4.PerformClick()
                                                                                        End Sub)
