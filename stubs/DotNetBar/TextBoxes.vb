@@ -1,5 +1,16 @@
 ' Stands in for the DevComponents control library: text boxes, combo box and combo items.
 Namespace DotNetBar.Controls
+    ' Draws WatermarkText over an empty field once the field has painted itself; Text stays empty.
+    Friend Module Watermark
+        Friend Sub Paint(field As Control, m As Message, text As String, color As Color, font As Font)
+            If m.Msg <> &HF OrElse field.Text <> "" OrElse String.IsNullOrEmpty(text) Then Return
+            Using g = field.CreateGraphics()
+                TextRenderer.DrawText(g, text, If(font, field.Font), New Rectangle(2, 0, field.ClientSize.Width - 4, field.ClientSize.Height),
+                    If(color.IsEmpty, SystemColors.GrayText, color), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            End Using
+        End Sub
+    End Module
+
     Public Class TextBoxX
         Inherits TextBox
         Public ReadOnly Property Border As New ElementStyle()
@@ -8,6 +19,11 @@ Namespace DotNetBar.Controls
         Public Property FocusHighlightColor As Color
         Public Property PreventEnterBeep As Boolean
         Public Property WatermarkText As String = ""
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            Watermark.Paint(Me, m, WatermarkText, Color.Empty, Nothing)
+        End Sub
     End Class
 
     Public Class InputButtonSettings
@@ -25,6 +41,11 @@ Namespace DotNetBar.Controls
         Public Property Style As eDotNetBarStyle
         Public Property WatermarkColor As Color
         Public Property WatermarkText As String = ""
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            Watermark.Paint(Me, m, WatermarkText, WatermarkColor, Nothing)
+        End Sub
     End Class
 
     ' Draws each item as its text (a ComboItem's Text).
@@ -44,6 +65,11 @@ Namespace DotNetBar.Controls
             End If
             e.DrawFocusRectangle()
             MyBase.OnDrawItem(e)
+        End Sub
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            Watermark.Paint(Me, m, WatermarkText, Color.Empty, WatermarkFont)
         End Sub
     End Class
 
