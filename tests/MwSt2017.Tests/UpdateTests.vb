@@ -121,18 +121,26 @@ Public Class UpdateTests
                End Sub)
     End Sub
 
+    ' The default target is the user's Desktop folder, which the start makes as every Windows user has it.
     <Fact>
     Sub FailedDownloadCanBeTriedAgain()
         Ui.Run(Sub()
-                   Dim desktop = Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop)).FullName
+                   Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
                    Dim f = Ui.StartNew()
                    Offer("9.9")
                    f.ButtonItem14.PerformClick()
-                   Ui.Services("stop update")
-                   Dim target As String = Nothing, enabled As Boolean, shown As String = Nothing
+                   Dim target As String = Nothing, installable, enabled As Boolean, shown As String = Nothing
                    Ui.OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
                                                    target = d.txtLocalFile.Text
+                                                   Ui.OnShow("Download abgeschlossen", Sub(m)
+                                                                                          m.Close()
+                                                                                          Ui.OnShow(d.Text, Sub()
+                                                                                                             installable = d.Button2.Enabled AndAlso File.Exists(Path.Combine(desktop, "mwst2018.exe"))
+                                                                                                             Ui.Services("stop update")
+                                                                                                             d.Button1.PerformClick()
+                                                                                                         End Sub)
+                                                                                      End Sub)
                                                    Ui.OnShow("Fehler", Sub(m)
                                                                         shown = Ui.Shown(m)
                                                                         m.Close()
@@ -149,6 +157,7 @@ Public Class UpdateTests
                        Ui.Services("start update")
                    End Try
                    Assert.Equal(desktop & "\mwst2018.exe", target)
+                   Assert.True(installable)
                    Assert.Contains("Connection refused", shown)
                    Assert.True(enabled)
                End Sub)
