@@ -1,5 +1,6 @@
 ' Stands in for the DevComponents control library: forms, style manager, tooltips and the message box.
 Imports System.ComponentModel
+Imports System.Reflection
 
 Namespace DotNetBar.Metro
     Public Class MetroForm
@@ -33,10 +34,40 @@ Namespace DotNetBar.Metro
             End Set
         End Property
 
+        ' Windows raises no Resize while a window is shown. Mono does when a hidden window is shown
+        ' again, with the state it had when it was hidden: a form that hides itself on minimising
+        ' would hide again while it is being shown.
+        Private showing As Boolean
+
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            showing = value
+            Try
+                MyBase.SetVisibleCore(value)
+            Finally
+                showing = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            If Not showing Then MyBase.OnResize(e)
+        End Sub
+
         ' Hiding a modal form ends its ShowDialog; Mono then closes it and raises FormClosed, which
         ' Windows does not for a form that was only hidden.
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             If Visible OrElse Not Modal Then MyBase.OnFormClosed(e)
+        End Sub
+
+        ' Windows disposes a tray icon made with the form's components along with the form. Mono's
+        ' NotifyIcon(container) does not join the container, and a docked one left to its finalizer
+        ' reaches for the display as the process ends, which then hangs or crashes. So it goes here.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then
+                For Each field In [GetType]().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(NotifyIcon))
+                    CType(field.GetValue(Me), NotifyIcon)?.Dispose()
+                Next
+            End If
+            MyBase.Dispose(disposing)
         End Sub
 
         ' Keys given as Shortcuts of a bar item on this form click that item.
