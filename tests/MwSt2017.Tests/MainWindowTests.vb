@@ -145,17 +145,24 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ' The exit item after a desktop alert has closed by itself: the program's process then ends by
+    ' itself, as the test's own process here (its test passed), with the tray icon docked.
     <Fact>
     Sub ExitEndsTheProgram()
         If Ui.Alone Then
             Ui.Run(Sub()
                        Dim f = Ui.StartNew()
+                       f.WindowState = FormWindowState.Minimized
+                       f.MwSt2014ÖffnenToolStripMenuItem.PerformClick()
+                       Do While Application.OpenForms.Cast(Of Form).Any(Function(a) a.Name = "DesktopAlert")
+                           Ui.Pump(100)
+                       Loop
                        f.ButtonItem18.PerformClick()
                        Ui.Pump(200)
                        Assert.Empty(Application.OpenForms)
-                       Environment.Exit(3)
                    End Sub)
+            Return
         End If
-        Assert.Equal(3, Ui.RunAlone("MwSt2017.Tests.MainWindowTests.ExitEndsTheProgram"))
+        Assert.Equal(0, Ui.RunAlone("MwSt2017.Tests.MainWindowTests.ExitEndsTheProgram"))
     End Sub
 End Class

@@ -204,6 +204,9 @@ Public Class SettingsAndViewsTests
                        s.SuperTabControl1.SelectedTabIndex = 1
                        Ui.Click(s.ColorPickerButton2)
                        Dim grid = Application.OpenForms.Cast(Of Form).First(Function(p) p.Name = "ColorPicker")
+                       ' A click in the grid activates it first, as the window manager does.
+                       grid.Activate()
+                       Ui.Pump(200)
                        Ui.Descendants(grid).OfType(Of Button).First(Function(b) b.BackColor = Color.Blue).PerformClick()
                        Assert.True(grid.IsDisposed)
                        s.SuperTabControl1.SelectedTabIndex = 3
@@ -293,13 +296,25 @@ Public Class SettingsAndViewsTests
     Sub MinimisingHidesToTheTrayAndTheMenuShowsTheWindowAgain()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   f.WindowState = FormWindowState.Minimized
-                   Ui.Pump(100)
+                   ' Minimised by the window manager, as its button does: the form learns it from the display.
+                   GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SetWindowState", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {f.Handle, FormWindowState.Minimized})
+                   Ui.Pump(300)
                    Assert.False(f.Visible)
                    Assert.Contains(Application.OpenForms.Cast(Of Form), Function(a) a.Name = "DesktopAlert" AndAlso a.Visible AndAlso a.Text.Contains("Das Programm wurde hier minimiert!."))
                    f.MwSt2014ÖffnenToolStripMenuItem.PerformClick()
+                   Ui.Pump(100)
                    Assert.True(f.Visible)
                    Assert.Equal(FormWindowState.Normal, f.WindowState)
+                   ' The bar shows its buttons again, and a click on "Neu" clears the fields.
+                   Ui.Type(f.netto, "5")
+                   Dim strip = f.Bar1.Controls.OfType(Of ToolStrip).Single()
+                   Dim neu = strip.Items(0)
+                   Assert.True(neu.Visible)
+                   Dim at As New MouseEventArgs(MouseButtons.Left, 1, neu.Bounds.X + neu.Width \ 2, neu.Bounds.Y + neu.Height \ 2, 0)
+                   For Each name In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+                       GetType(ToolStrip).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(strip, {at})
+                   Next
+                   Assert.Equal("", f.netto.Text)
                End Sub)
     End Sub
 

@@ -37,6 +37,8 @@ Module Ui
         t.Start()
         ready.Wait()
         host = made
+        ' The last test's windows close as the program's do at its end, tray icon and all.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(Sub() Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose()))
     End Sub
 
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
@@ -159,14 +161,15 @@ Module Ui
     ReadOnly Property Alone As Boolean = Environment.GetEnvironmentVariable("MWST_ALONE") IsNot Nothing
 
     ''' <summary>Runs the named test of this assembly again in a process of its own, with the same
-    ''' HOME and display, and gives that process's exit code.</summary>
+    ''' HOME and display, and gives that process's exit code; -1 if it has not ended after a minute.</summary>
     Function RunAlone(test As String) As Integer
         Dim runner = Environment.GetCommandLineArgs()(0)
         Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noappdomain -method ""{2}""", runner, GetType(Ui).Assembly.Location, test)) With {.UseShellExecute = False}
         info.EnvironmentVariables("MWST_ALONE") = "1"
         Using child = Process.Start(info)
-            child.WaitForExit()
-            Return child.ExitCode
+            If child.WaitForExit(60000) Then Return child.ExitCode
+            child.Kill()
+            Return -1
         End Using
     End Function
 
