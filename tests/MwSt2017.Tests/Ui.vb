@@ -38,7 +38,7 @@ Module Ui
         ready.Wait()
         host = made
         ' The last test's windows close as the program's do at its end, tray icon and all.
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(Sub() Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose()))
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(AddressOf CloseWindows)
     End Sub
 
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
@@ -86,7 +86,7 @@ Module Ui
     ''' application framework's default instance.</summary>
     Function Start() As Form1
         MySettings.Default.Save()
-        Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
+        CloseWindows()
         ' A closed modal window is only hidden: every default instance goes, the new start makes new ones.
         For Each window In MyProject.Forms.GetType().GetProperties()
             window.SetValue(MyProject.Forms, Nothing)
@@ -99,7 +99,7 @@ Module Ui
 
     ''' <summary>Starts from the default settings, as a first start under a new user does.</summary>
     Function StartNew() As Form1
-        Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
+        CloseWindows()
         ' The tests run under their own HOME, so every settings store in it is the program's.
         For Each store In IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)).GetFiles("user.config", IO.SearchOption.AllDirectories)
             store.Delete()
@@ -107,6 +107,11 @@ Module Ui
         MySettings.Default.Reload()
         Return Start()
     End Function
+
+    ''' <summary>Disposes every open window, as the program's end does.</summary>
+    Sub CloseWindows()
+        Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Dispose())
+    End Sub
 
     Sub Pump(ms As Integer)
         Dim watch = Stopwatch.StartNew()
