@@ -38,10 +38,20 @@ Module Module1
 
         If My.Computer.Network.IsAvailable = True Then
 
-            My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini")
-            Dim V_datum_altes_bausparprogramm As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini")
+            Dim V_datum_altes_bausparprogramm As String
+            Dim Version_neu As Version
+            ' A file left by an interrupted earlier check is overwritten. The versions are compared
+            ' part by part as numbers, so 1.10 is newer than 1.9.
+            Try
+                My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini", "", "", False, 100000, True)
+                V_datum_altes_bausparprogramm = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
+                Version_neu = New Version(V_datum_altes_bausparprogramm)
+            Catch ex As Exception
+                ' At start a failed check shows nothing, as without a network.
+                Exit Sub
+            End Try
 
-            If V_datum_altes_bausparprogramm > Application.ProductVersion Then
+            If Version_neu > My.Application.Info.Version Then
                 DesktopAlert.AlertPosition = eAlertPosition.BottomRight
                 DesktopAlert.AlertColor = eDesktopAlertColor.Red
                 DesktopAlert.AutoCloseTimeOut = 10
@@ -69,10 +79,20 @@ Module Module1
 
         If My.Computer.Network.IsAvailable = True Then
 
-            My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini")
-            Dim V_datum_altes_bausparprogramm As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini")
+            Dim V_datum_altes_bausparprogramm As String
+            Dim Version_neu As Version
+            ' A file left by an interrupted earlier check is overwritten. The versions are compared
+            ' part by part as numbers, so 1.10 is newer than 1.9.
+            Try
+                My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini", "", "", False, 100000, True)
+                V_datum_altes_bausparprogramm = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
+                Version_neu = New Version(V_datum_altes_bausparprogramm)
+            Catch ex As Exception
+                DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
 
-            If V_datum_altes_bausparprogramm > Application.ProductVersion Then
+            If Version_neu > My.Application.Info.Version Then
                 DesktopAlert.AlertPosition = eAlertPosition.BottomRight
                 DesktopAlert.AlertColor = eDesktopAlertColor.Red
                 DesktopAlert.AutoCloseTimeOut = 10

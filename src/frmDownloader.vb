@@ -50,7 +50,7 @@ Public Class frmDownloader
 
         Try
             FolderBrowserDialog1.Description = "Bitte wählen Sie hier den Pfad aus, wohin die Datei geladen werden soll."
-            FolderBrowserDialog1.ShowDialog()
+            If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             txtLocalFile.Text = FolderBrowserDialog1.SelectedPath & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
             My.Settings.LocalPfad_Check = CBool(FolderBrowserDialog1.SelectedPath)
@@ -67,6 +67,7 @@ Public Class frmDownloader
         ProgressBar1.Maximum = 100
 
         Button2.Enabled = False
+        If httpClient IsNot Nothing Then httpClient.Dispose()
         httpClient = New WebClient
         Button1.Enabled = False
 

@@ -3,7 +3,8 @@ Imports MwSt2017.My
 Imports Application = System.Windows.Forms.Application
 
 ' The update jobs against the update server stand-in: the check on demand and at start, and the download.
-' The installed version is the running program's, here the test runner's Application.ProductVersion.
+' The installed version is the running program's, here the test runner's: the update check compares
+' with its assembly version, frmUpdate shows its Application.ProductVersion.
 Public Class UpdateTests
     Implements IDisposable
 
@@ -31,27 +32,50 @@ Public Class UpdateTests
         End Get
     End Property
 
+    Private Shared ReadOnly Installed As Version = MyProject.Application.Info.Version
+
+    ''' <summary>Runs the steps with the update server stopped, and starts it again.</summary>
+    Private Shared Sub ServerDown(steps As Action)
+        Ui.Services("stop update")
+        Try
+            steps()
+        Finally
+            Ui.Services("start update")
+        End Try
+    End Sub
+
     <Fact>
     Sub CheckShowsANewerVersionOrNone()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   Offer("9.9")
+                   Dim shown As New List(Of String)
+                   Ui.Answer("Prüfung abgeschlossen", DialogResult.OK, shown)
+                   ' Each part counts as a number: a minor part of 19 is newer than one of 9. A file
+                   ' that an interrupted check left behind is overwritten.
+                   Dim newer = Installed.Major & "." & (Installed.Minor + 10)
+                   Offer(newer)
+                   File.WriteAllText(Application.CommonAppDataPath & "mwst2018.ini", "")
                    f.ButtonItem14.PerformClick()
+                   Assert.Empty(shown)
                    Assert.Contains("MwSt. 2018" & vbCrLf & "Es ist eine neue Version verfügbar. Bitte aktualisieren Sie die Software.", Alerts())
                    Dim u = Ui.OpenForm(Of frmUpdate)()
-                   Assert.Contains(">9.9<", u.ReflectionLabel1.Text)
+                   Assert.Contains(">" & newer & "<", u.ReflectionLabel1.Text)
                    Assert.Equal("Momentan installiert: " & Application.ProductVersion, u.LabelX2.Text)
                    Assert.True(IniGone)
 
-                   Offer(Application.ProductVersion)
+                   Offer(Installed.ToString() & vbCrLf)
                    f = Ui.StartNew()
-                   Dim shown As New List(Of String)
-                   Ui.Answer("Prüfung abgeschlossen", DialogResult.OK, shown)
                    f.ButtonItem14.PerformClick()
                    Assert.Contains("Kein Update verfügbar", shown.Single())
                    Assert.Null(Ui.OpenForm(Of frmUpdate)())
                    Assert.Empty(Alerts())
                    Assert.True(IniGone)
+
+                   shown.Clear()
+                   Ui.Answer("Fehler", DialogResult.OK, shown)
+                   ServerDown(Sub() f.ButtonItem14.PerformClick())
+                   Assert.Contains("Connection refused", shown.Single())
+                   Assert.Null(Ui.OpenForm(Of frmUpdate)())
                End Sub)
     End Sub
 
@@ -74,10 +98,15 @@ Public Class UpdateTests
                    Assert.NotEmpty(Alerts())
                    Assert.True(IniGone)
 
-                   Offer(Application.ProductVersion)
+                   Offer(Installed.ToString())
                    Ui.Start()
                    Assert.Null(Ui.OpenForm(Of frmUpdate)())
                    Assert.Empty(Alerts())
+
+                   ' With the server down the start goes on without an update window.
+                   ServerDown(Sub() f = Ui.Start())
+                   Assert.True(f.Visible)
+                   Assert.Null(Ui.OpenForm(Of frmUpdate)())
                End Sub)
     End Sub
 
@@ -88,9 +117,14 @@ Public Class UpdateTests
                    Dim f = Ui.StartNew()
                    Offer("9.9")
                    f.ButtonItem14.PerformClick()
-                   Dim progress As New List(Of String), shown As New List(Of String)
+                   Dim progress As New List(Of String), shown As New List(Of String), kept As Boolean
                    Ui.OnShow("Update Downloader", Sub(w)
                                                    Dim d = DirectCast(w, frmDownloader)
+                                                   ' A cancelled folder dialog keeps the target.
+                                                   Dim before = d.txtLocalFile.Text
+                                                   Ui.OnShow("Browse For Folder", Sub(b) b.Controls.OfType(Of Button).Single(Function(x) x.Text = "Cancel").PerformClick())
+                                                   d.Button3.PerformClick()
+                                                   kept = d.txtLocalFile.Text = before
                                                    d.FolderBrowserDialog1.SelectedPath = folder
                                                    Ui.OnShow("Browse For Folder", Sub(b) b.Controls.OfType(Of Button).Single(Function(x) x.Text = "OK").PerformClick())
                                                    d.Button3.PerformClick()
@@ -101,6 +135,7 @@ Public Class UpdateTests
                                                    d.Button1.PerformClick()
                                                End Sub)
                    Ui.OpenForm(Of frmUpdate)().ButtonX1.PerformClick()
+                   Assert.True(kept)
                    Dim target = Path.Combine(folder, "mwst2018.exe")
                    Assert.Equal(File.ReadAllBytes(Path.Combine(Served, "mwst2018.exe")), File.ReadAllBytes(target))
                    Assert.Contains("Der Download wurde erfolgreich abgeschlossen.", shown.Single())
