@@ -31,6 +31,7 @@ Public Class Form1
         If My.Settings.Upgraded = False Then
             My.Settings.Upgrade()
             My.Settings.Upgraded = True
+            My.Settings.Save()
             ToastNotification.ToastBackColor = Color.Green
             ToastNotification.Show(Me, "Programmeinstellungen geupdated!" & vbNewLine _
                 & vbNewLine & "Die Einstellungen wurden nach dem Update übernommen.", My.Resources.Update1, 5000, eToastGlowColor.Green, eToastPosition.MiddleCenter)
@@ -439,7 +440,8 @@ Public Class Form1
             Case 22 'STRG + V
                 netto.Select()
                 netto.Clear()
-                netto.SelectionStart = My.Computer.Clipboard.GetText
+                netto.SelectedText = My.Computer.Clipboard.GetText
+                e.Handled = True
             ' Codes 44 to 57 are ',', '-', '.', '/' and the digits. They pass through unhandled,
             ' so the box keeps them. Every other key not listed is swallowed by Case Else.
             Case 44 To 57 'Zahlen 0 to 9 and 44 to 57
@@ -454,12 +456,17 @@ Public Class Form1
                 ' The tax is rounded to two places before brutto is built from it, so the shown
                 ' brutto always equals netto plus the shown tax. Example at 19 %: netto 10.05
                 ' gives 1.9095, shown as 1.91, so brutto is 11.96. An empty or non-numeric netto
-                ' or rate makes the conversion throw here.
-                Dim mwertsteuer As Double = (CDbl(netto.Text) * x.Text) / 100
-                mwstanteil.Text = Format(mwertsteuer, "0.00")
+                ' or rate shows a toast.
+                Try
+                    Dim mwertsteuer As Double = (CDbl(netto.Text) * x.Text) / 100
+                    mwstanteil.Text = Format(mwertsteuer, "0.00")
 
-                Dim bruttowert As Double = CDbl(netto.Text) + (CDbl(mwstanteil.Text) / 1)
-                brutto.Text = Format(bruttowert, "0.00")
+                    Dim bruttowert As Double = CDbl(netto.Text) + (CDbl(mwstanteil.Text) / 1)
+                    brutto.Text = Format(bruttowert, "0.00")
+                Catch ex As Exception
+                    ToastNotification.ToastBackColor = Color.Crimson
+                    ToastNotification.Show(Me, "Keine Wert vorhanden oder unvollständig", My.Resources.achtung, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+                End Try
 
             Case 8 'backspace
 
@@ -477,20 +484,27 @@ Public Class Form1
             Case 22 'STRG + V
                 brutto.Select()
                 brutto.Clear()
-                brutto.SelectionStart = My.Computer.Clipboard.GetText
+                brutto.SelectedText = My.Computer.Clipboard.GetText
+                e.Handled = True
             Case 13
                 e.Handled = True
                 ' This reverses the rate: the factor is 1 + rate/100, so 19 gives 1.19. Example:
-                ' brutto 10 becomes 10 / 1.19 = 8.4034, shown as 8.40.
-                Dim MwSteuerWert As Double = 1 + (x.Text / 100)
-                Dim Bruttowert As Double = CDbl(brutto.Text) / MwSteuerWert
-                netto.Text = Format(Bruttowert, "0.00")
-                mwstanteil.Text = Format(mwstanteil.Text, "0.00")
-                ' The tax is brutto minus the already rounded netto, not brutto times the rate, so
-                ' netto and tax add up exactly to brutto. In the example 10 - 8.40 gives 1.60.
-                ' CDbl reads back text written by Format, so both must use the same culture.
-                Dim sum As Double = CDbl(brutto.Text) - CDbl(netto.Text)
-                mwstanteil.Text = Format(CDbl(sum), "0.00")
+                ' brutto 10 becomes 10 / 1.19 = 8.4034, shown as 8.40. An empty or non-numeric
+                ' brutto or rate shows a toast.
+                Try
+                    Dim MwSteuerWert As Double = 1 + (x.Text / 100)
+                    Dim Bruttowert As Double = CDbl(brutto.Text) / MwSteuerWert
+                    netto.Text = Format(Bruttowert, "0.00")
+                    mwstanteil.Text = Format(mwstanteil.Text, "0.00")
+                    ' The tax is brutto minus the already rounded netto, not brutto times the rate, so
+                    ' netto and tax add up exactly to brutto. In the example 10 - 8.40 gives 1.60.
+                    ' CDbl reads back text written by Format, so both must use the same culture.
+                    Dim sum As Double = CDbl(brutto.Text) - CDbl(netto.Text)
+                    mwstanteil.Text = Format(CDbl(sum), "0.00")
+                Catch ex As Exception
+                    ToastNotification.ToastBackColor = Color.Crimson
+                    ToastNotification.Show(Me, "Keine Wert vorhanden oder unvollständig", My.Resources.achtung, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
+                End Try
             Case 44 To 57 'Zahlen 0 to 9 and 44 to 57
             Case 3 'STRG + C
                 ButtonItem9_Click(Nothing, Nothing)

@@ -50,6 +50,14 @@ Public Class MainWindowTests
                    Assert.Equal("10,05", f.netto.Text)
                    Assert.Equal("1,91", f.mwstanteil.Text)
                    Assert.Equal("11,96", f.brutto.Text)
+                   ' Ctrl+V puts the clipboard's text in place of the field's; Enter in an empty field
+                   ' shows a toast.
+                   Clipboard.SetText("250")
+                   Ui.Type(f.netto, ChrW(22) & vbCr)
+                   Assert.Equal({"250", "47,50", "297,50"}, {f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
+                   f.netto.Clear()
+                   Ui.Type(f.netto, vbCr)
+                   Assert.Contains("Keine Wert vorhanden oder unvollständig", Ui.Shown(f))
                End Sub)
     End Sub
 
@@ -64,6 +72,12 @@ Public Class MainWindowTests
                    Ui.Type(f.brutto, vbCr)
                    Assert.Equal("9,35", f.netto.Text)
                    Assert.Equal("0,65", f.mwstanteil.Text)
+                   ' Pasted text that is no amount: Enter shows a toast.
+                   Clipboard.SetText("10 EUR")
+                   Ui.Type(f.brutto, ChrW(22))
+                   Assert.Equal("10 EUR", f.brutto.Text)
+                   Ui.Type(f.brutto, vbCr)
+                   Assert.Contains("Keine Wert vorhanden oder unvollständig", Ui.Shown(f))
                End Sub)
     End Sub
 
