@@ -41,7 +41,7 @@ Public Class Form1
 
         If My.Settings.MwStProzent <> "" Then
             x.Text = My.Settings.MwStProzent
-        Else
+        ElseIf x.Items.Count > 0 Then
             x.SelectedIndex = 0
         End If
 

@@ -11,6 +11,9 @@ Module Module1
 
         Form1.x.Items.Clear()
 
+        ' An empty list, saved after every rate was deleted, has no rate to read.
+        If My.Settings.MwSt_Saetze = "" Then Exit Sub
+
         M = My.Settings.MwSt_Saetze.Substring(1).Split(New Char() {"|"c})
 
         For Each e In M
@@ -24,6 +27,9 @@ Module Module1
 
 
         frmKleines.x.Items.Clear()
+
+        ' An empty list, saved after every rate was deleted, has no rate to read.
+        If My.Settings.MwSt_Saetze = "" Then Exit Sub
 
         M = My.Settings.MwSt_Saetze.Substring(1).Split(New Char() {"|"c})
 

@@ -109,31 +109,37 @@ Public Class frmKleines
             Case 22
                 brutto.Select()
                 brutto.Clear()
-                brutto.SelectionStart = My.Computer.Clipboard.GetText
+                brutto.SelectedText = My.Computer.Clipboard.GetText
+                e.Handled = True
             Case 13
                 e.Handled = True
 
-                Dim Rechen_Brutto_MWST As Double
+                Try
+                    Dim Rechen_Brutto_MWST As Double
 
-                ' x.Text holds the rate in percent and is converted as a number, so 19 gives the
-                ' factor 1.19.
-                Rechen_Brutto_MWST = 1 + x.Text / 100
+                    ' x.Text holds the rate in percent and is converted as a number, so 19 gives the
+                    ' factor 1.19.
+                    Rechen_Brutto_MWST = 1 + x.Text / 100
 
-                Dim brutto_geteilt As Double
+                    Dim brutto_geteilt As Double
 
-                ' The gross amount divided by the factor gives net, e.g. 100 / 1.19 = 84.0336.
-                ' Empty or non-numeric text in either field throws here.
-                brutto_geteilt = brutto.Text / Rechen_Brutto_MWST
+                    ' The gross amount divided by the factor gives net, e.g. 100 / 1.19 = 84.0336.
+                    ' Empty or non-numeric text in either field shows the "Kein Wert!" toast.
+                    brutto_geteilt = brutto.Text / Rechen_Brutto_MWST
 
-                netto.Text = Format(brutto_geteilt, "0.00")
+                    netto.Text = Format(brutto_geteilt, "0.00")
 
 
 
-                mwstanteil.Text = Format(mwstanteil.Text, "0.00")
+                    mwstanteil.Text = Format(mwstanteil.Text, "0.00")
 
-                ' Tax is gross minus the already rounded net, so net plus tax always adds back to
-                ' the entered gross, e.g. 100 - 84.03 = 15.97.
-                mwstanteil.Text = brutto.Text - netto.Text
+                    ' Tax is gross minus the already rounded net, so net plus tax always adds back to
+                    ' the entered gross, e.g. 100 - 84.03 = 15.97.
+                    mwstanteil.Text = Format(brutto.Text - netto.Text, "0.00")
+                Catch ex As Exception
+                    DevComponents.DotNetBar.ToastNotification.ToastBackColor = Color.Crimson
+                    DevComponents.DotNetBar.ToastNotification.Show(Me, "Kein Wert!", My.Resources.achtung, 3000, DevComponents.DotNetBar.eToastGlowColor.Blue, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+                End Try
 
             ' Character codes 44 to 57 cover comma, minus, period, slash and the digits. Comma is
             ' the German decimal separator.
@@ -153,7 +159,8 @@ Public Class frmKleines
             Case 22
                 netto.Select()
                 netto.Clear()
-                netto.SelectionStart = My.Computer.Clipboard.GetText
+                netto.SelectedText = My.Computer.Clipboard.GetText
+                e.Handled = True
             Case 44 To 57
                 '-- 0-9 , OK    
             Case 3
@@ -161,15 +168,21 @@ Public Class frmKleines
             Case 13
                 e.Handled = True
 
-                Dim Satz_netto As Double
+                Try
+                    Dim Satz_netto As Double
 
-                ' Net times the rate in percent, e.g. 100 * 19 / 100 = 19.
-                Satz_netto = netto.Text * x.Text / 100
-                mwstanteil.Text = Format(Satz_netto, "0.00")
+                    ' Net times the rate in percent, e.g. 100 * 19 / 100 = 19. Empty or non-numeric
+                    ' text shows the "Kein Wert!" toast.
+                    Satz_netto = netto.Text * x.Text / 100
+                    mwstanteil.Text = Format(Satz_netto, "0.00")
 
-                ' Dividing by 1 turns the tax text into a number, so + adds instead of joining two
-                ' strings: 100 + 19 = 119.00.
-                brutto.Text = Format(netto.Text + (mwstanteil.Text / 1), "0.00")
+                    ' Dividing by 1 turns the tax text into a number, so + adds instead of joining two
+                    ' strings: 100 + 19 = 119.00.
+                    brutto.Text = Format(netto.Text + (mwstanteil.Text / 1), "0.00")
+                Catch ex As Exception
+                    DevComponents.DotNetBar.ToastNotification.ToastBackColor = Color.Crimson
+                    DevComponents.DotNetBar.ToastNotification.Show(Me, "Kein Wert!", My.Resources.achtung, 3000, DevComponents.DotNetBar.eToastGlowColor.Blue, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+                End Try
             Case 8 '--löschen
             Case Else
                 e.Handled = True

@@ -75,8 +75,8 @@ Public Class frmOpt1
 
             Dim idx As Integer = .SelectedIndex
 
-            ' Abbrechen, wenn bereits unterster Eintrag ausgewählt ist  
-            If idx >= .Items.Count - 1 Then Return
+            ' Abbrechen, wenn nichts oder bereits unterster Eintrag ausgewählt ist  
+            If idx < 0 Or idx >= .Items.Count - 1 Then Return
 
             ' Aktuellen Eintrag temporär speichern  
             Dim o As Object = .SelectedItem
@@ -100,8 +100,8 @@ Public Class frmOpt1
 
             Dim idx As Integer = .SelectedIndex
 
-            ' Abbrechen, wenn bereits unterster Eintrag ausgewählt ist  
-            If idx >= .Items.Count - 1 Then Return
+            ' Abbrechen, wenn nichts oder bereits unterster Eintrag ausgewählt ist  
+            If idx < 0 Or idx >= .Items.Count - 1 Then Return
 
             ' Aktuellen Eintrag temporär speichern  
             Dim o As Object = .SelectedItem
