@@ -41,7 +41,7 @@ Public Class frmAnmeldung
     End Sub
 
     Private Sub WizardPage2_NextButtonClick(sender As Object, e As CancelEventArgs) Handles WizardPage2.NextButtonClick
-        RichTextBoxEx1.Text = Replace(RichTextBoxEx1.Text, "#ANREDE#", ComboBoxEx1.Text)
+        RichTextBoxEx1.Text = Replace(My.Resources.EMAIL_HTML, "#ANREDE#", ComboBoxEx1.Text)
         RichTextBoxEx1.Text = Replace(RichTextBoxEx1.Text, "#NAME#", TextBoxX3.Text)
     End Sub
 
@@ -61,7 +61,7 @@ Public Class frmAnmeldung
     End Sub
 
     Sub Newsletter()
-        Me.WebBrowser1.Navigate("http://www.vendor.example/newsletter2015/nl.php?MailingListId=2&FormId=1&FormEncoding=HTML&Action=subscribe&u_EMail=" & TextBoxX1.Text)
+        Me.WebBrowser1.Navigate("http://www.vendor.example/newsletter2015/nl.php?MailingListId=2&FormId=1&FormEncoding=HTML&Action=subscribe&u_EMail=" & Uri.EscapeDataString(TextBoxX1.Text))
     End Sub
 
     Private Sub RichTextBoxEx1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxEx1.TextChanged
