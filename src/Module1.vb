@@ -44,14 +44,14 @@ Module Module1
 
         If My.Computer.Network.IsAvailable = True Then
 
-            Dim V_datum_altes_bausparprogramm As String
+            Dim Version_neu_Text As String
             Dim Version_neu As Version
             ' A file left by an interrupted earlier check is overwritten. The versions are compared
             ' part by part as numbers, so 1.10 is newer than 1.9.
             Try
                 My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini", "", "", False, 100000, True)
-                V_datum_altes_bausparprogramm = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
-                Version_neu = New Version(V_datum_altes_bausparprogramm)
+                Version_neu_Text = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
+                Version_neu = New Version(Version_neu_Text)
             Catch ex As Exception
                 ' At start a failed check shows nothing, as without a network.
                 Exit Sub
@@ -64,7 +64,7 @@ Module Module1
                 DesktopAlert.TextMarkupEnabled = True
                 DesktopAlert.Show("<b>MwSt. 2018</b><br />Es ist eine neue Version verfügbar. Bitte aktualisieren Sie die Software.", My.Resources.update)
 
-                frmUpdate.ReflectionLabel1.Text = "<b><font size=""+20""><font color=""#B02B2C"">" & V_datum_altes_bausparprogramm & "</font></font></b>"
+                frmUpdate.ReflectionLabel1.Text = "<b><font size=""+20""><font color=""#B02B2C"">" & Version_neu_Text & "</font></font></b>"
                 frmUpdate.Show(Form1)
 
                 '=============================
@@ -85,14 +85,14 @@ Module Module1
 
         If My.Computer.Network.IsAvailable = True Then
 
-            Dim V_datum_altes_bausparprogramm As String
+            Dim Version_neu_Text As String
             Dim Version_neu As Version
             ' A file left by an interrupted earlier check is overwritten. The versions are compared
             ' part by part as numbers, so 1.10 is newer than 1.9.
             Try
                 My.Computer.Network.DownloadFile("http://www.updates.example/update/mwst2018.ini", Application.CommonAppDataPath & "mwst2018.ini", "", "", False, 100000, True)
-                V_datum_altes_bausparprogramm = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
-                Version_neu = New Version(V_datum_altes_bausparprogramm)
+                Version_neu_Text = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "mwst2018.ini").Trim()
+                Version_neu = New Version(Version_neu_Text)
             Catch ex As Exception
                 DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -105,7 +105,7 @@ Module Module1
                 DesktopAlert.TextMarkupEnabled = True
                 DesktopAlert.Show("<b>MwSt. 2018</b><br />Es ist eine neue Version verfügbar. Bitte aktualisieren Sie die Software.", My.Resources.update)
 
-                frmUpdate.ReflectionLabel1.Text = "<b><font size=""+20""><font color=""#B02B2C"">" & V_datum_altes_bausparprogramm & "</font></font></b>"
+                frmUpdate.ReflectionLabel1.Text = "<b><font size=""+20""><font color=""#B02B2C"">" & Version_neu_Text & "</font></font></b>"
                 frmUpdate.Show(Form1)
 
                 '=============================
