@@ -12,7 +12,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Select Case Asc(e.KeyChar)
-            Case 110 'N
+            Case 110 'n
                 mwstanteil.Clear()
                 netto.Clear()
                 brutto.Clear()
@@ -252,8 +252,8 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem12_Click(sender As Object, e As EventArgs) Handles ButtonItem12.Click
-        Dim frmInfo As New Copyright1
-        frmInfo.ShowDialog(Me)
+        Dim frmCopyright As New Copyright1
+        frmCopyright.ShowDialog(Me)
     End Sub
 
     Private Sub ButtonItem13_Click(sender As Object, e As EventArgs) Handles ButtonItem13.Click
@@ -461,7 +461,7 @@ Public Class Form1
                     Dim mwertsteuer As Double = (CDbl(netto.Text) * x.Text) / 100
                     mwstanteil.Text = Format(mwertsteuer, "0.00")
 
-                    Dim bruttowert As Double = CDbl(netto.Text) + (CDbl(mwstanteil.Text) / 1)
+                    Dim bruttowert As Double = CDbl(netto.Text) + CDbl(mwstanteil.Text)
                     brutto.Text = Format(bruttowert, "0.00")
                 Catch ex As Exception
                     ToastNotification.ToastBackColor = Color.Crimson
@@ -492,15 +492,14 @@ Public Class Form1
                 ' brutto 10 becomes 10 / 1.19 = 8.4034, shown as 8.40. An empty or non-numeric
                 ' brutto or rate shows a toast.
                 Try
-                    Dim MwSteuerWert As Double = 1 + (x.Text / 100)
-                    Dim Bruttowert As Double = CDbl(brutto.Text) / MwSteuerWert
-                    netto.Text = Format(Bruttowert, "0.00")
-                    mwstanteil.Text = Format(mwstanteil.Text, "0.00")
+                    Dim MwStFaktor As Double = 1 + (x.Text / 100)
+                    Dim Nettowert As Double = CDbl(brutto.Text) / MwStFaktor
+                    netto.Text = Format(Nettowert, "0.00")
                     ' The tax is brutto minus the already rounded netto, not brutto times the rate, so
                     ' netto and tax add up exactly to brutto. In the example 10 - 8.40 gives 1.60.
                     ' CDbl reads back text written by Format, so both must use the same culture.
-                    Dim sum As Double = CDbl(brutto.Text) - CDbl(netto.Text)
-                    mwstanteil.Text = Format(CDbl(sum), "0.00")
+                    Dim Steuerwert As Double = CDbl(brutto.Text) - CDbl(netto.Text)
+                    mwstanteil.Text = Format(Steuerwert, "0.00")
                 Catch ex As Exception
                     ToastNotification.ToastBackColor = Color.Crimson
                     ToastNotification.Show(Me, "Keine Wert vorhanden oder unvollständig", My.Resources.achtung, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
