@@ -5,7 +5,7 @@ Public Class frmKleines
     Private Sub frmKleines_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This runs after the window has already closed, so answering No cannot keep it open. It
         ' only brings back the main window.
-        Dim result As DialogResult = MessageBoxEx.Show("Wollen Sie das komplette Programm beenden?" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Falls Sie nur die Ansicht wechseln wollten, dann" & Chr(13) & Chr(10) & "klicken Sie beim nächsten Mal einfach auf den " & Chr(13) & Chr(10) & "Button mit dem Pfeil unten links im Fenster." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Klicken Sie auf <NEIN> um die Ansicht zu wechseln" & Chr(13) & Chr(10) & "ohne das Programm zu beenden.", "MwSt. 2014 beenden", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+        Dim result As DialogResult = MessageBoxEx.Show("Wollen Sie das komplette Programm beenden?" & vbCrLf & vbCrLf & "Falls Sie nur die Ansicht wechseln wollten, dann" & vbCrLf & "klicken Sie beim nächsten Mal einfach auf den " & vbCrLf & "Button mit dem Pfeil unten links im Fenster." & vbCrLf & vbCrLf & "Klicken Sie auf <NEIN> um die Ansicht zu wechseln" & vbCrLf & "ohne das Programm zu beenden.", "MwSt. 2014 beenden", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
         Select Case result
             Case System.Windows.Forms.DialogResult.Yes
@@ -58,7 +58,7 @@ Public Class frmKleines
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmKleines_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Select Case Asc(e.KeyChar)
             Case 27
                 Me.Close()
@@ -129,10 +129,6 @@ Public Class frmKleines
 
                     netto.Text = Format(brutto_geteilt, "0.00")
 
-
-
-                    mwstanteil.Text = Format(mwstanteil.Text, "0.00")
-
                     ' Tax is gross minus the already rounded net, so net plus tax always adds back to
                     ' the entered gross, e.g. 100 - 84.03 = 15.97.
                     mwstanteil.Text = Format(brutto.Text - netto.Text, "0.00")
@@ -169,12 +165,12 @@ Public Class frmKleines
                 e.Handled = True
 
                 Try
-                    Dim Satz_netto As Double
+                    Dim Steuerbetrag As Double
 
                     ' Net times the rate in percent, e.g. 100 * 19 / 100 = 19. Empty or non-numeric
                     ' text shows the "Kein Wert!" toast.
-                    Satz_netto = netto.Text * x.Text / 100
-                    mwstanteil.Text = Format(Satz_netto, "0.00")
+                    Steuerbetrag = netto.Text * x.Text / 100
+                    mwstanteil.Text = Format(Steuerbetrag, "0.00")
 
                     ' Dividing by 1 turns the tax text into a number, so + adds instead of joining two
                     ' strings: 100 + 19 = 119.00.
