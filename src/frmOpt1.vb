@@ -7,7 +7,6 @@ Public Class frmOpt1
         ' Return on an empty string, where Substring(1) would throw.
         If strAllItems = "" Then Return
 
-        Dim temp_strAllItems As String
         Dim temp() As String
 
         ' strAllItems starts with "|" and also separates the rates with "|", so the first
@@ -16,9 +15,7 @@ Public Class frmOpt1
 
         For w = 0 To temp.Length - 1
 
-            temp_strAllItems = temp(w)
-
-            ListBox1.Items.Add(temp_strAllItems)
+            ListBox1.Items.Add(temp(w))
 
         Next
 
@@ -131,7 +128,7 @@ Public Class frmOpt1
         If TextBox1.TextLength = 0 Then Button1.Enabled = False
 
     End Sub
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ListBox1.Items.Add(TextBox1.Text)
 
@@ -142,7 +139,7 @@ Public Class frmOpt1
         TextBox1.Select()
 
     End Sub
-    Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
 
         ' Walk backwards so each RemoveAt only shifts items that were already checked.
         For i = ListBox1.Items.Count To 0 Step -1
