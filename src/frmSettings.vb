@@ -112,7 +112,7 @@ Public Class frmSettings
         End Try
     End Function
 
-    Public Function AutostrartAdd(ByVal AppName As String, ByVal AppPath As String)
+    Public Function AutostartAdd(ByVal AppName As String, ByVal AppPath As String)
         Return AutostartAdd(AppName, AppPath, True)
     End Function
 
