@@ -4,7 +4,7 @@ Public Class frmDownloader
 
     Private WithEvents httpClient As WebClient
 
-    Public DownloadPfad2 As String = "http://www.downloads.example/mwst2017.exe"
+    Public DownloadURL As String = "http://www.downloads.example/mwst2017.exe"
 
     Public DownloadDateiZeichen As Integer
 
@@ -16,7 +16,7 @@ Public Class frmDownloader
 
     End Sub
 
-    Private Sub frmDownload_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDownloader_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtLocalFile.Clear()
         CheckClose.Checked = My.Settings.FormCloseCheck
         CheckPfad.Checked = My.Settings.LocalPfad_Check
@@ -26,17 +26,17 @@ Public Class frmDownloader
         End If
 
         If CheckPfad.Checked = False Then
-            txtLocalFile.Text = Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
+            txtLocalFile.Text = Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) & "\" & DownloadURL.Substring(DownloadURL.LastIndexOf("/") + 1)
         End If
 
         Button2.Enabled = False
 
-        lblDownloadURL.Text = DownloadPfad2
+        lblDownloadURL.Text = DownloadURL
         If lblDownloadURL.Text.StartsWith("http://") = True Then
-            DownloadPfad2 = lblDownloadURL.Text
+            DownloadURL = lblDownloadURL.Text
         Else
             lblDownloadURL.Text = "http://" & lblDownloadURL.Text
-            DownloadPfad2 = lblDownloadURL.Text
+            DownloadURL = lblDownloadURL.Text
         End If
     End Sub
 
@@ -52,7 +52,7 @@ Public Class frmDownloader
             FolderBrowserDialog1.Description = "Bitte wählen Sie hier den Pfad aus, wohin die Datei geladen werden soll."
             If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-            txtLocalFile.Text = FolderBrowserDialog1.SelectedPath & "\" & DownloadPfad2.Substring(DownloadPfad2.LastIndexOf("/") + 1)
+            txtLocalFile.Text = FolderBrowserDialog1.SelectedPath & "\" & DownloadURL.Substring(DownloadURL.LastIndexOf("/") + 1)
             My.Settings.LocalPfad_Check = CBool(FolderBrowserDialog1.SelectedPath)
         Catch ex As Exception
 
@@ -72,7 +72,7 @@ Public Class frmDownloader
         Button1.Enabled = False
 
         Try
-            httpClient.DownloadFileAsync(New Uri(DownloadPfad2), txtLocalFile.Text)
+            httpClient.DownloadFileAsync(New Uri(DownloadURL), txtLocalFile.Text)
             lblProgress.Visible = True
             ProgressBar1.Visible = True
         Catch ex As System.Exception
@@ -120,7 +120,7 @@ Public Class frmDownloader
             received = 1
         End If
 
-        lblProgress.Text = received.ToString() & " KB " & "von" & " " & total.ToString() & " " & "KB"
+        lblProgress.Text = received.ToString() & " KB von " & total.ToString() & " KB"
 
     End Sub
 

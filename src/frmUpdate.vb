@@ -2,7 +2,7 @@ Imports DevComponents.DotNetBar.Controls
 
 Public Class frmUpdate
 
-    Private Sub frmAutoUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         StyleManager1.ManagerStyle = My.Settings.FormStyle
         LabelX2.Text = "Momentan installiert: " & Application.ProductVersion
@@ -17,7 +17,7 @@ Public Class frmUpdate
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 
         Try
-            frmDownloader.DownloadPfad2 = "http://www.updates.example/mwst2018.exe"
+            frmDownloader.DownloadURL = "http://www.updates.example/mwst2018.exe"
             frmDownloader.ShowDialog(Me)
 
         Catch ex As Exception
