@@ -77,7 +77,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.gp_Steuer = New DevComponents.DotNetBar.Controls.GroupPanel()
-        Me.x = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.mwstsatz = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.mwstanteil = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.gp_Brutto = New DevComponents.DotNetBar.Controls.GroupPanel()
         Me.brutto = New DevComponents.DotNetBar.Controls.TextBoxX()
@@ -633,7 +633,7 @@ Partial Class Form1
         Me.gp_Steuer.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.gp_Steuer.CanvasColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.gp_Steuer.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
-        Me.gp_Steuer.Controls.Add(Me.x)
+        Me.gp_Steuer.Controls.Add(Me.mwstsatz)
         Me.gp_Steuer.Controls.Add(Me.mwstanteil)
         Me.gp_Steuer.Controls.Add(Me.LinkLabel3)
         Me.gp_Steuer.Controls.Add(Me.Label6)
@@ -676,18 +676,18 @@ Partial Class Form1
         '
         'x
         '
-        Me.x.DisplayMember = "Text"
-        Me.x.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
-        Me.x.FocusHighlightEnabled = True
-        Me.x.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.x.ForeColor = System.Drawing.Color.Black
-        Me.x.FormattingEnabled = True
-        Me.x.ItemHeight = 29
-        Me.x.Location = New System.Drawing.Point(94, 19)
-        Me.x.Name = "x"
-        Me.x.Size = New System.Drawing.Size(58, 35)
-        Me.x.Style = DevComponents.DotNetBar.eDotNetBarStyle.Metro
-        Me.x.TabIndex = 16
+        Me.mwstsatz.DisplayMember = "Text"
+        Me.mwstsatz.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
+        Me.mwstsatz.FocusHighlightEnabled = True
+        Me.mwstsatz.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mwstsatz.ForeColor = System.Drawing.Color.Black
+        Me.mwstsatz.FormattingEnabled = True
+        Me.mwstsatz.ItemHeight = 29
+        Me.mwstsatz.Location = New System.Drawing.Point(94, 19)
+        Me.mwstsatz.Name = "mwstsatz"
+        Me.mwstsatz.Size = New System.Drawing.Size(58, 35)
+        Me.mwstsatz.Style = DevComponents.DotNetBar.eDotNetBarStyle.Metro
+        Me.mwstsatz.TabIndex = 16
         '
         'mwstanteil
         '
@@ -916,7 +916,7 @@ Partial Class Form1
     Friend WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
     Friend WithEvents brutto As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents mwstanteil As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents x As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents mwstsatz As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
 
 End Class

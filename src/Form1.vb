@@ -40,9 +40,9 @@ Public Class Form1
         Satz_einlesen()
 
         If My.Settings.MwStProzent <> "" Then
-            x.Text = My.Settings.MwStProzent
-        ElseIf x.Items.Count > 0 Then
-            x.SelectedIndex = 0
+            mwstsatz.Text = My.Settings.MwStProzent
+        ElseIf mwstsatz.Items.Count > 0 Then
+            mwstsatz.SelectedIndex = 0
         End If
 
         If My.Settings.VorderCheck = True Then
@@ -110,7 +110,7 @@ Public Class Form1
         Dim item As Object
         ' Rebuilt before each dialog as all rate entries joined with a leading "|", e.g. "|19|7".
         strAllItems = ""
-        For Each item In x.Items
+        For Each item In mwstsatz.Items
             strAllItems = strAllItems & "|" & CStr(item)
         Next
         frmOpt1.ShowDialog(Me)
@@ -172,7 +172,7 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem3_Click(sender As Object, e As EventArgs) Handles ButtonItem3.Click
-        My.Settings.MwStProzent = x.Text
+        My.Settings.MwStProzent = mwstsatz.Text
         My.Settings.Save()
     End Sub
 
@@ -227,7 +227,7 @@ Public Class Form1
             ' The labels make this text non-empty even when all fields are blank, so blank fields
             ' are copied rather than reported.
             Clipboard.SetText(netto.Text & " (Netto)" & vbNewLine _
-            & mwstanteil.Text & " (" & x.Text & " %)" & vbNewLine _
+            & mwstanteil.Text & " (" & mwstsatz.Text & " %)" & vbNewLine _
             & brutto.Text & " (Brutto)" & vbNewLine)
             ToastNotification.ToastBackColor = Color.Green
             ToastNotification.Show(Me, "Berechnung in Zwischenablage eingefügt.", My.Resources.zwischenablage, 3000, eToastGlowColor.Red, eToastPosition.MiddleCenter)
@@ -244,7 +244,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ButtonItem11_Click(sender As Object, e As EventArgs) Handles ButtonItem11.Click
         Me.Hide()
-        frmKleines.x.Text = x.Text
+        frmKleines.mwstsatz.Text = mwstsatz.Text
         frmKleines.netto.Text = netto.Text
         frmKleines.brutto.Text = brutto.Text
         frmKleines.mwstanteil.Text = mwstanteil.Text
@@ -458,7 +458,7 @@ Public Class Form1
                 ' gives 1.9095, shown as 1.91, so brutto is 11.96. An empty or non-numeric netto
                 ' or rate shows a toast.
                 Try
-                    Dim mwertsteuer As Double = (CDbl(netto.Text) * x.Text) / 100
+                    Dim mwertsteuer As Double = (CDbl(netto.Text) * mwstsatz.Text) / 100
                     mwstanteil.Text = Format(mwertsteuer, "0.00")
 
                     Dim bruttowert As Double = CDbl(netto.Text) + CDbl(mwstanteil.Text)
@@ -492,7 +492,7 @@ Public Class Form1
                 ' brutto 10 becomes 10 / 1.19 = 8.4034, shown as 8.40. An empty or non-numeric
                 ' brutto or rate shows a toast.
                 Try
-                    Dim MwStFaktor As Double = 1 + (x.Text / 100)
+                    Dim MwStFaktor As Double = 1 + (mwstsatz.Text / 100)
                     Dim Nettowert As Double = CDbl(brutto.Text) / MwStFaktor
                     netto.Text = Format(Nettowert, "0.00")
                     ' The tax is brutto minus the already rounded netto, not brutto times the rate, so

@@ -9,7 +9,7 @@ Module Module1
         Dim e As String
 
 
-        Form1.x.Items.Clear()
+        Form1.mwstsatz.Items.Clear()
 
         ' An empty list, saved after every rate was deleted, has no rate to read.
         If My.Settings.MwSt_Saetze = "" Then Exit Sub
@@ -17,7 +17,7 @@ Module Module1
         M = My.Settings.MwSt_Saetze.Substring(1).Split(New Char() {"|"c})
 
         For Each e In M
-            Form1.x.Items.Add(e)
+            Form1.mwstsatz.Items.Add(e)
         Next e
 
     End Sub
@@ -26,7 +26,7 @@ Module Module1
         Dim e As String
 
 
-        frmKleines.x.Items.Clear()
+        frmKleines.mwstsatz.Items.Clear()
 
         ' An empty list, saved after every rate was deleted, has no rate to read.
         If My.Settings.MwSt_Saetze = "" Then Exit Sub
@@ -34,7 +34,7 @@ Module Module1
         M = My.Settings.MwSt_Saetze.Substring(1).Split(New Char() {"|"c})
 
         For Each e In M
-            frmKleines.x.Items.Add(e)
+            frmKleines.mwstsatz.Items.Add(e)
         Next e
 
     End Sub

@@ -37,7 +37,7 @@ Partial Class frmKleines
         Me.netto = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.mwstanteil = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.brutto = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.x = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.mwstsatz = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.SuspendLayout()
         '
         'LinkLabel1
@@ -210,16 +210,16 @@ Partial Class frmKleines
         '
         'x
         '
-        Me.x.DisplayMember = "Text"
-        Me.x.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
-        Me.x.ForeColor = System.Drawing.Color.Black
-        Me.x.FormattingEnabled = True
-        Me.x.ItemHeight = 14
-        Me.x.Location = New System.Drawing.Point(5, 42)
-        Me.x.Name = "x"
-        Me.x.Size = New System.Drawing.Size(45, 20)
-        Me.x.Style = DevComponents.DotNetBar.eDotNetBarStyle.OfficeMobile2014
-        Me.x.TabIndex = 36
+        Me.mwstsatz.DisplayMember = "Text"
+        Me.mwstsatz.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
+        Me.mwstsatz.ForeColor = System.Drawing.Color.Black
+        Me.mwstsatz.FormattingEnabled = True
+        Me.mwstsatz.ItemHeight = 14
+        Me.mwstsatz.Location = New System.Drawing.Point(5, 42)
+        Me.mwstsatz.Name = "mwstsatz"
+        Me.mwstsatz.Size = New System.Drawing.Size(45, 20)
+        Me.mwstsatz.Style = DevComponents.DotNetBar.eDotNetBarStyle.OfficeMobile2014
+        Me.mwstsatz.TabIndex = 36
         '
         'frmKleines
         '
@@ -231,7 +231,7 @@ Partial Class frmKleines
         Me.Controls.Add(Me.ButtonX3)
         Me.Controls.Add(Me.ButtonX2)
         Me.Controls.Add(Me.ButtonX1)
-        Me.Controls.Add(Me.x)
+        Me.Controls.Add(Me.mwstsatz)
         Me.Controls.Add(Me.brutto)
         Me.Controls.Add(Me.mwstanteil)
         Me.Controls.Add(Me.netto)
@@ -257,7 +257,7 @@ Partial Class frmKleines
     Friend WithEvents netto As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents mwstanteil As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents brutto As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents x As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents mwstsatz As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX3 As DevComponents.DotNetBar.ButtonX

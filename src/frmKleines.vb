@@ -91,7 +91,7 @@ Public Class frmKleines
         ' Every rate is prefixed with "|", e.g. items 7 and 19 give "|7|19".
         strAllItems = ""
 
-        For Each item As Object In x.Items
+        For Each item As Object In mwstsatz.Items
             strAllItems = strAllItems & "|" & CStr(item)
         Next
 
@@ -117,9 +117,9 @@ Public Class frmKleines
                 Try
                     Dim Rechen_Brutto_MWST As Double
 
-                    ' x.Text holds the rate in percent and is converted as a number, so 19 gives the
+                    ' mwstsatz.Text holds the rate in percent and is converted as a number, so 19 gives the
                     ' factor 1.19.
-                    Rechen_Brutto_MWST = 1 + x.Text / 100
+                    Rechen_Brutto_MWST = 1 + mwstsatz.Text / 100
 
                     Dim brutto_geteilt As Double
 
@@ -169,7 +169,7 @@ Public Class frmKleines
 
                     ' Net times the rate in percent, e.g. 100 * 19 / 100 = 19. Empty or non-numeric
                     ' text shows the "Kein Wert!" toast.
-                    Steuerbetrag = netto.Text * x.Text / 100
+                    Steuerbetrag = netto.Text * mwstsatz.Text / 100
                     mwstanteil.Text = Format(Steuerbetrag, "0.00")
 
                     ' Dividing by 1 turns the tax text into a number, so + adds instead of joining two
@@ -254,7 +254,7 @@ Public Class frmKleines
         Form1.netto.Text = netto.Text
         Form1.brutto.Text = brutto.Text
         Form1.mwstanteil.Text = mwstanteil.Text
-        Form1.x.Text = x.Text
+        Form1.mwstsatz.Text = mwstsatz.Text
         Me.Hide()
         Form1.Show()
     End Sub

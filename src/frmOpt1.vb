@@ -167,9 +167,9 @@ Public Class frmOpt1
         My.Settings.Save()
 
         ' Both pickers are cleared first so refilling them does not duplicate entries.
-        Form1.x.Items.Clear()
+        Form1.mwstsatz.Items.Clear()
 
-        frmKleines.x.Items.Clear()
+        frmKleines.mwstsatz.Items.Clear()
 
         If strAllItems <> "" Then
 
@@ -181,9 +181,9 @@ Public Class frmOpt1
 
                 temp_item = temp(w)
 
-                Form1.x.Items.Add(temp_item)
+                Form1.mwstsatz.Items.Add(temp_item)
 
-                frmKleines.x.Items.Add(temp_item)
+                frmKleines.mwstsatz.Items.Add(temp_item)
 
             Next
 

@@ -8,8 +8,8 @@ Public Class MainWindowTests
     Sub StartShowsTheRatesAndTheFreeVersion()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   Assert.Equal({"19", "7"}, f.x.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-                   Assert.Equal("19", f.x.Text)
+                   Assert.Equal({"19", "7"}, f.mwstsatz.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                   Assert.Equal("19", f.mwstsatz.Text)
                    Assert.True(f.LinkLabel2.Visible)
                    Assert.False(f.ButtonItem2.Enabled)
                    Assert.False(f.ButtonItem11.Enabled)
@@ -32,8 +32,8 @@ Public Class MainWindowTests
                        .Save()
                    End With
                    Dim f = Ui.Start()
-                   Assert.Equal(3, f.x.Items.Count)
-                   Assert.Equal("7", f.x.Text)
+                   Assert.Equal(3, f.mwstsatz.Items.Count)
+                   Assert.Equal("7", f.mwstsatz.Text)
                    Assert.True(f.TopMost)
                    Assert.True(f.SwitchButton1.Value)
                    Assert.Equal(Color.Red.ToArgb(), f.netto.ForeColor.ToArgb())
@@ -68,7 +68,7 @@ Public Class MainWindowTests
                    Ui.Type(f.brutto, "10" & vbCr)
                    Assert.Equal("8,40", f.netto.Text)
                    Assert.Equal("1,60", f.mwstanteil.Text)
-                   f.x.SelectedIndex = 1
+                   f.mwstsatz.SelectedIndex = 1
                    Ui.Type(f.brutto, vbCr)
                    Assert.Equal("9,35", f.netto.Text)
                    Assert.Equal("0,65", f.mwstanteil.Text)

@@ -63,10 +63,10 @@ Public Class SettingsAndViewsTests
                    End Sub)
                    Follow(f.LinkLabel3)
                    Assert.Equal("|7|5,5", MySettings.Default.MwSt_Saetze)
-                   Assert.Equal("7|5,5", Items(f.x))
-                   Assert.Equal("7|5,5", Items(MyProject.Forms.frmKleines.x))
+                   Assert.Equal("7|5,5", Items(f.mwstsatz))
+                   Assert.Equal("7|5,5", Items(MyProject.Forms.frmKleines.mwstsatz))
                    f = Ui.Start()
-                   Assert.Equal("7|5,5", Items(f.x))
+                   Assert.Equal("7|5,5", Items(f.mwstsatz))
                    ' With every rate deleted and saved the program still starts, with an empty list.
                    Ui.During(Of frmOpt1)(Sub(o)
                        o.ListBox1.SetSelected(0, True)
@@ -76,7 +76,7 @@ Public Class SettingsAndViewsTests
                    End Sub)
                    Follow(f.LinkLabel3)
                    Assert.Equal("", MySettings.Default.MwSt_Saetze)
-                   Assert.Empty(Ui.Start().x.Items)
+                   Assert.Empty(Ui.Start().mwstsatz.Items)
                End Sub)
     End Sub
 
@@ -85,12 +85,12 @@ Public Class SettingsAndViewsTests
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
                    f.ButtonItem2.Enabled = True
-                   f.x.SelectedIndex = 1
+                   f.mwstsatz.SelectedIndex = 1
                    f.ButtonItem3.PerformClick()
                    f.Location = New Point(40, 30)
                    f.ButtonItem4.PerformClick()
                    f = Ui.Start()
-                   Assert.Equal("7", f.x.Text)
+                   Assert.Equal("7", f.mwstsatz.Text)
                    Assert.Equal(New Point(40, 30), f.Location)
                    f.ButtonItem2.Enabled = True
                    f.ButtonItem5.PerformClick()
@@ -131,11 +131,11 @@ Public Class SettingsAndViewsTests
     Sub CompactViewCalculatesCopiesClearsEditsRatesAndHandsBack()
         Ui.Run(Sub()
                    Dim f = Ui.StartNew()
-                   f.x.SelectedIndex = 1
+                   f.mwstsatz.SelectedIndex = 1
                    Ui.Type(f.netto, "200" & vbCr)
                    Compact(f, Sub(k)
                        Assert.False(f.Visible)
-                       Assert.Equal({"7", "200", "14,00", "214,00"}, {k.x.Text, k.netto.Text, k.mwstanteil.Text, k.brutto.Text})
+                       Assert.Equal({"7", "200", "14,00", "214,00"}, {k.mwstsatz.Text, k.netto.Text, k.mwstanteil.Text, k.brutto.Text})
                        Assert.True(k.ButtonX1.Enabled)
                        Ui.Type(k.netto, "n")
                        Assert.Equal("", k.netto.Text & k.mwstanteil.Text & k.brutto.Text)
@@ -158,14 +158,14 @@ Public Class SettingsAndViewsTests
                        Assert.Equal(2, toasts())
                        Clipboard.SetText("119")
                        Ui.Type(k.brutto, ChrW(22))
-                       k.x.SelectedIndex = 0
+                       k.mwstsatz.SelectedIndex = 0
                        Ui.Type(k.brutto, vbCr)
                        Assert.Equal({"100,00", "19,00"}, {k.netto.Text, k.mwstanteil.Text})
                        k.Location = New Point(60, 50)
                        k.ButtonX5.PerformClick()
                    End Sub)
                    Assert.True(f.Visible)
-                   Assert.Equal({"19", "100,00", "19,00", "119"}, {f.x.Text, f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
+                   Assert.Equal({"19", "100,00", "19,00", "119"}, {f.mwstsatz.Text, f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
                    f = Ui.Start()
                    Compact(f, Sub(k)
                        Assert.Equal(New Point(60, 50), k.Location)
@@ -174,7 +174,7 @@ Public Class SettingsAndViewsTests
                        Ui.Type(o.TextBox1, "10")
                        o.Button1.PerformClick()
                        o.ButtonX2.PerformClick()
-                       Assert.Equal("19|7|10", Items(k.x))
+                       Assert.Equal("19|7|10", Items(k.mwstsatz))
                        k.ButtonX4.PerformClick()
                        Ui.Type(k.brutto, "5")
                        Ui.Type(k.brutto, "0")
@@ -184,7 +184,7 @@ Public Class SettingsAndViewsTests
                        Ui.Type(k.brutto, ChrW(27))
                    End Sub)
                    Assert.True(f.Visible)
-                   Assert.Equal("19|7|10", Items(f.x))
+                   Assert.Equal("19|7|10", Items(f.mwstsatz))
                End Sub)
     End Sub
 
@@ -287,7 +287,7 @@ Public Class SettingsAndViewsTests
         If Ui.Alone Then
             Ui.Run(Sub()
                        Dim f = Ui.Start()
-                       Assert.Equal("16", f.x.Text)
+                       Assert.Equal("16", f.mwstsatz.Text)
                        Ui.Answer("Update in den Einstellungen", DialogResult.OK)
                        Settings(f, Sub(s)
                            s.SuperTabControl1.SelectedTabIndex = 4
@@ -310,8 +310,8 @@ Public Class SettingsAndViewsTests
         Ui.Run(Sub()
                    MySettings.Default.Reload()
                    Dim f = Ui.Start()
-                   Assert.Equal("19|7", Items(f.x))
-                   Assert.Equal("19", f.x.Text)
+                   Assert.Equal("19|7", Items(f.mwstsatz))
+                   Assert.Equal("19", f.mwstsatz.Text)
                    Assert.Equal(ePanelColorTable.Default, f.gp_Steuer.ColorTable)
                    Assert.Equal("1", f.ButtonItem15.NotificationMarkText)
                End Sub)
