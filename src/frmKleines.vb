@@ -115,17 +115,17 @@ Public Class frmKleines
                 e.Handled = True
 
                 Try
-                    Dim Rechen_Brutto_MWST As Double
+                    Dim MwStFaktor As Double
 
                     ' mwstsatz.Text holds the rate in percent and is converted as a number, so 19 gives the
                     ' factor 1.19.
-                    Rechen_Brutto_MWST = 1 + mwstsatz.Text / 100
+                    MwStFaktor = 1 + mwstsatz.Text / 100
 
                     Dim brutto_geteilt As Double
 
                     ' The gross amount divided by the factor gives net, e.g. 100 / 1.19 = 84.0336.
                     ' Empty or non-numeric text in either field shows the "Kein Wert!" toast.
-                    brutto_geteilt = brutto.Text / Rechen_Brutto_MWST
+                    brutto_geteilt = brutto.Text / MwStFaktor
 
                     netto.Text = Format(brutto_geteilt, "0.00")
 
