@@ -39,8 +39,19 @@ Namespace DotNetBar.Metro
         ' would hide again while it is being shown.
         Private showing As Boolean
 
+        ' Mono's ShowDialog disables the other open forms and enables them again only in its
+        ' OnFormClosed, which a modal form that was only hidden doesn't reach (Mono raises FormClosed
+        ' then only with a DialogResult set, and OnFormClosed below stops there); Windows enables them
+        ' when the dialog ends. So hiding a modal form enables them here.
         Protected Overrides Sub SetVisibleCore(value As Boolean)
             showing = value
+            If Not value AndAlso Modal Then
+                Dim disabled = CType(GetType(Form).GetField("disabled_by_showdialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Me), ArrayList)
+                For Each f As Form In disabled
+                    f.Enabled = True
+                Next
+                disabled.Clear()
+            End If
             Try
                 MyBase.SetVisibleCore(value)
             Finally

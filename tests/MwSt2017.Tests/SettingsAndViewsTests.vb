@@ -164,7 +164,8 @@ Public Class SettingsAndViewsTests
                        k.Location = New Point(60, 50)
                        k.ButtonX5.PerformClick()
                    End Sub)
-                   Assert.True(f.Visible)
+                   ' Back through the arrow button the main window takes input again, not only through Esc.
+                   Assert.True(f.Visible And f.netto.CanFocus)
                    Assert.Equal({"19", "100,00", "19,00", "119"}, {f.mwstsatz.Text, f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
                    f = Ui.Start()
                    Compact(f, Sub(k)
