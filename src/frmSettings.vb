@@ -165,7 +165,9 @@ Public Class frmSettings
         If DevComponents.DotNetBar.MessageBoxEx.Show(Me, "Es werden alle Einstellungen inkl. der Registrierung auf zurückgesetzt. <br/><br/>Möchten Sie wirklich fortfahren?", "ACHTUNG", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
             My.Settings.Reset()
             ' Ends the process at once with exit code 0, so the program next starts with the
-            ' default settings.
+            ' default settings. Environment.Exit disposes no form, so the main window's tray icon
+            ' is hidden first, as its tray menu's "Beenden" does.
+            Form1.NotifyIcon1.Visible = False
             Environment.Exit(0)
         End If
     End Sub

@@ -307,7 +307,10 @@ Public Class SettingsAndViewsTests
                        .Save()
                    End With
                End Sub)
+        ' The process ends at once, also with the tray icon docked: no finalizer left to reach the display.
+        Dim ending = Stopwatch.StartNew()
         Assert.Equal(0, Ui.RunAlone("MwSt2017.Tests.SettingsAndViewsTests.ResetRestoresTheDefaultsAndEndsTheProgram"))
+        Assert.InRange(ending.ElapsedMilliseconds, 0, 20000)
         Ui.Run(Sub()
                    MySettings.Default.Reload()
                    Dim f = Ui.Start()

@@ -37,8 +37,9 @@ Module Ui
         t.Start()
         ready.Wait()
         host = made
-        ' The last test's windows close as the program's do at its end, tray icon and all.
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(AddressOf CloseWindows)
+        ' The last test's windows close as the program's do at its end, tray icon and all. A process of
+        ' its own ends as the program ends it, with what the program leaves open.
+        If Not Alone Then AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Run(AddressOf CloseWindows)
     End Sub
 
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
